@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class EditConfig_Small
+Partial Class EditConfig_
     Inherits System.Windows.Forms.UserControl
 
     'UserControl 重写 Dispose，以清理组件列表。

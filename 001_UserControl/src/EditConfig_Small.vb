@@ -1,4 +1,4 @@
-Public Class EditConfig_Small
+Public Class EditConfig_
 
     Dim _cName As String = "CName"
 
@@ -434,6 +434,21 @@ Public Class EditConfig_Small
         正常显示 = 0
 
         显示时间 = 1
+
+        ' Names the page designers use: the two time displays share 显示时间, the rest show as
+        ' 正常显示 through the CViewStyle setter.
+        Time = 1
+        ITime2 = 1
+        CView = 2
+        Temperature = 3
+        NumTrack = 4
+        CVNumFloat = 5
+        CTrack = 6
+        DigitalUpDownView = 7
+        CVHex = 8
+        CEdit = 9
+        CNumLineTrackView = 10
+        CVStyle = 11
 
     End Enum
 
