@@ -142,9 +142,12 @@ Public Class Common
         End If
     End Sub
 
+    ''' <summary>The work loop's result messages; the main window shows them.</summary>
+    Public Shared Event Ev_MsgboxShow As De_MsgboxShow
+
     Public Shared Sub MsgboxShow(ByVal msg As String)
         debugPrint(msg)
-        MsgBox(msg, MsgBoxStyle.Information)
+        RaiseEvent Ev_MsgboxShow(msg)
     End Sub
 
     Public Shared Sub ExitButtonShow(ByVal flag As Boolean)

@@ -36,7 +36,8 @@ Public Class InPW
             OperatePower = 0
             MsgBox(Info(NorleNix.InPW.info_Text.密码错误或无权操作), MsgBoxStyle.Information, Info(NorleNix.InPW.info_Text.提示))
         End If
-        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        ' A wrong password answers Cancel, so no caller takes it as correct.
+        Me.DialogResult = IIf(OperatePower > 0, System.Windows.Forms.DialogResult.OK, System.Windows.Forms.DialogResult.Cancel)
         Me.Close()
     End Sub
 

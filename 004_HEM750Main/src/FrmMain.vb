@@ -1,0 +1,134 @@
+Imports System.IO
+
+''' <summary>
+''' The main window: the page tree beside the open page, the menu jobs, and the timer that runs
+''' the controller's work loop. The settings (the InitStr keys) live in one key=value file beside
+''' the program.
+''' </summary>
+Public Class FrmMain
+
+    ''' <summary>The main window's resources per Common.Language.</summary>
+    Private ReadOnly Cultures() As String = {"zh-CN", "zh-TW", "en"}
+
+    ''' <summary>Set while a cycle runs; its transfers pump events, so the timer can tick inside.</summary>
+    Private CycleBusy As Boolean
+
+    Public Shared Function SettingsFile() As String
+        Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "HEM750Main.ini")
+    End Function
+
+    Private Sub LoadSettings()
+        InitValue = New String() {"HEM750", CInt(Common._Language.Chinese), Common.COM.PortName, "", "", "", ""}
+        If File.Exists(SettingsFile) Then
+            For Each line As String In File.ReadAllLines(SettingsFile)
+                Dim k As Integer = Array.IndexOf(InitStr, line.Split("="c)(0))
+                If k >= 0 Then InitValue(k) = line.Substring(line.IndexOf("="c) + 1)
+            Next
+        Else
+            SaveSettings()
+        End If
+        Common.Language = Val(InitValue(1))
+        Common.COM.PortName = InitValue(2)
+        ' The password cells InPW reads, as stored.
+        Common.OperatePW(0, 0) = InitValue(3)
+        Common.OperatePW(0, 1) = InitValue(4)
+        Common.OperatePW(1, 0) = InitValue(5)
+    End Sub
+
+    Private Sub SaveSettings()
+        File.WriteAllLines(SettingsFile, InitStr.Select(Function(k, i) k & "=" & InitValue(i)))
+    End Sub
+
+    Private Sub FrmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LoadSettings()
+        Common.Frm_MDI = Me
+        Common.TopLable = TopLable
+        Common.LableModeName = LableModeName
+        Common.ProgressBar = ProgressBar1
+        AddHandler Common.Ev_MsgboxShow, AddressOf ShowMessage
+        LanguageHelper.SetLanguage(Cultures(Common.Language), Me)
+        ' Only one controller: HEM750.New loads the defaults.
+        CurrentContr = New HEM750.HEM750(InitValue(0))
+        CurrentContr.LoadTree(TreeView1)
+        Timer1.Start()
+    End Sub
+
+    Private Sub ShowMessage(ByVal msg As String)
+        MsgBox(msg, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        If CycleBusy Then Return
+        CycleBusy = True
+        Try
+            CurrentContr.Main_Cycle()
+        Finally
+            CycleBusy = False
+        End Try
+    End Sub
+
+    Private Sub TreeView1_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
+        CurrentContr.TreeViewEvents(e)
+    End Sub
+
+    Private Sub MenuRead_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuRead.Click
+        Common.ComCmd.RConfig = True
+    End Sub
+
+    Private Sub MenuWrite_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuWrite.Click
+        ' The open page stores its edits first, as SaveFile has it do.
+        Common.ReadValueFlag = False
+        If Common.fr IsNot Nothing Then
+            Common.fr.Visible = False
+            Common.fr.Visible = True
+        End If
+        Common.ComCmd.WConfig = True
+    End Sub
+
+    Private Sub MenuOpen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuOpen.Click
+        If OpenFileDialog1.ShowDialog(Me) <> DialogResult.OK Then Return
+        If Not CurrentContr.LoadFile(OpenFileDialog1.FileName) Then MsgBox(OpenFileDialog1.FileName, MsgBoxStyle.Exclamation, MenuOpen.Text)
+    End Sub
+
+    Private Sub MenuSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuSave.Click
+        If SaveFileDialog1.ShowDialog(Me) <> DialogResult.OK Then Return
+        If Not CurrentContr.SaveFile(SaveFileDialog1.FileName) Then MsgBox(SaveFileDialog1.FileName, MsgBoxStyle.Exclamation, MenuSave.Text)
+    End Sub
+
+    Private Sub MenuLang_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuLangC.Click, MenuLangTW.Click, MenuLangE.Click
+        Common.Language = CType(sender, ToolStripItem).Tag
+        InitValue(1) = CInt(Common.Language)
+        SaveSettings()
+        LanguageHelper.SetLanguage(Cultures(Common.Language), Me)
+        ' Pages take their texts on Load, so the tree is rebuilt and its first page reopened.
+        CurrentContr.LoadTree(TreeView1)
+    End Sub
+
+    Private Sub MenuPort_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuPort.Click
+        Dim name As String = InputBox(MenuPort.Text, MenuPort.Text, Common.COM.PortName)
+        If name = "" Then Return
+        Common.COM.Close()
+        Common.COM.PortName = name
+        InitValue(2) = name
+        SaveSettings()
+        ' The base cycle reopens the link; the work loop starts again from its reset step.
+        Common.WorkNum = 0
+    End Sub
+
+    Private Sub MenuExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuExit.Click
+        Close()
+    End Sub
+
+    Private Sub FrmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' No exit while a configuration write runs.
+        If Common.ExitLocked Then
+            e.Cancel = True
+            Return
+        End If
+        Timer1.Stop()
+        If Common.fr IsNot Nothing Then Common.fr.Close()
+        Common.fr = Nothing
+        Common.COM.Close()
+    End Sub
+
+End Class
