@@ -88,7 +88,7 @@ Public Class Common
     Public Shared TCP_IP As Boolean
     Public Shared TestConnect As Boolean
     ''' <summary>The TCP link's client; nothing selects TCP, so it stays Nothing.</summary>
-    Public Shared TCPClient As TCPClient
+    Public Shared TCPClient As ModbusTcpClient
     Public Shared YzCode As Byte
     Public Shared Com_Err As Boolean = True
     Public Shared Com_Hold As Boolean

@@ -7,7 +7,7 @@ Imports System.IO
 ''' </summary>
 Public Class FrmMain
 
-    ''' <summary>The main window's resources per Common.Language.</summary>
+    ''' <summary>The main window's resources per NorleNix.Common.Language.</summary>
     Private ReadOnly Cultures() As String = {"zh-CN", "zh-TW", "en"}
 
     ''' <summary>Set while a cycle runs; its transfers pump events, so the timer can tick inside.</summary>
@@ -18,7 +18,7 @@ Public Class FrmMain
     End Function
 
     Private Sub LoadSettings()
-        InitValue = New String() {"HEM750", CInt(Common._Language.Chinese), Common.COM.PortName, "", "", "", ""}
+        InitValue = New String() {"HEM750", CInt(NorleNix.Common._Language.Chinese), NorleNix.Common.COM.PortName, "", "", "", ""}
         If File.Exists(SettingsFile) Then
             For Each line As String In File.ReadAllLines(SettingsFile)
                 Dim k As Integer = Array.IndexOf(InitStr, line.Split("="c)(0))
@@ -27,12 +27,12 @@ Public Class FrmMain
         Else
             SaveSettings()
         End If
-        Common.Language = Val(InitValue(1))
-        Common.COM.PortName = InitValue(2)
+        NorleNix.Common.Language = Val(InitValue(1))
+        NorleNix.Common.COM.PortName = InitValue(2)
         ' The password cells InPW reads, as stored.
-        Common.OperatePW(0, 0) = InitValue(3)
-        Common.OperatePW(0, 1) = InitValue(4)
-        Common.OperatePW(1, 0) = InitValue(5)
+        NorleNix.Common.OperatePW(0, 0) = InitValue(3)
+        NorleNix.Common.OperatePW(0, 1) = InitValue(4)
+        NorleNix.Common.OperatePW(1, 0) = InitValue(5)
     End Sub
 
     Private Sub SaveSettings()
@@ -41,12 +41,12 @@ Public Class FrmMain
 
     Private Sub FrmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadSettings()
-        Common.Frm_MDI = Me
-        Common.TopLable = TopLable
-        Common.LableModeName = LableModeName
-        Common.ProgressBar = ProgressBar1
-        AddHandler Common.Ev_MsgboxShow, AddressOf ShowMessage
-        LanguageHelper.SetLanguage(Cultures(Common.Language), Me)
+        NorleNix.Common.Frm_MDI = Me
+        NorleNix.Common.TopLable = TopLable
+        NorleNix.Common.LableModeName = LableModeName
+        NorleNix.Common.ProgressBar = ProgressBar1
+        AddHandler NorleNix.Common.Ev_MsgboxShow, AddressOf ShowMessage
+        LanguageHelper.SetLanguage(Cultures(NorleNix.Common.Language), Me)
         ' Only one controller: HEM750.New loads the defaults.
         CurrentContr = New HEM750.HEM750(InitValue(0))
         CurrentContr.LoadTree(TreeView1)
@@ -72,17 +72,17 @@ Public Class FrmMain
     End Sub
 
     Private Sub MenuRead_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuRead.Click
-        Common.ComCmd.RConfig = True
+        NorleNix.Common.ComCmd.RConfig = True
     End Sub
 
     Private Sub MenuWrite_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuWrite.Click
         ' The open page stores its edits first, as SaveFile has it do.
-        Common.ReadValueFlag = False
-        If Common.fr IsNot Nothing Then
-            Common.fr.Visible = False
-            Common.fr.Visible = True
+        NorleNix.Common.ReadValueFlag = False
+        If NorleNix.Common.fr IsNot Nothing Then
+            NorleNix.Common.fr.Visible = False
+            NorleNix.Common.fr.Visible = True
         End If
-        Common.ComCmd.WConfig = True
+        NorleNix.Common.ComCmd.WConfig = True
     End Sub
 
     Private Sub MenuOpen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuOpen.Click
@@ -96,23 +96,23 @@ Public Class FrmMain
     End Sub
 
     Private Sub MenuLang_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuLangC.Click, MenuLangTW.Click, MenuLangE.Click
-        Common.Language = CType(sender, ToolStripItem).Tag
-        InitValue(1) = CInt(Common.Language)
+        NorleNix.Common.Language = CType(sender, ToolStripItem).Tag
+        InitValue(1) = CInt(NorleNix.Common.Language)
         SaveSettings()
-        LanguageHelper.SetLanguage(Cultures(Common.Language), Me)
+        LanguageHelper.SetLanguage(Cultures(NorleNix.Common.Language), Me)
         ' Pages take their texts on Load, so the tree is rebuilt and its first page reopened.
         CurrentContr.LoadTree(TreeView1)
     End Sub
 
     Private Sub MenuPort_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuPort.Click
-        Dim name As String = InputBox(MenuPort.Text, MenuPort.Text, Common.COM.PortName)
+        Dim name As String = InputBox(MenuPort.Text, MenuPort.Text, NorleNix.Common.COM.PortName)
         If name = "" Then Return
-        Common.COM.Close()
-        Common.COM.PortName = name
+        NorleNix.Common.COM.Close()
+        NorleNix.Common.COM.PortName = name
         InitValue(2) = name
         SaveSettings()
         ' The base cycle reopens the link; the work loop starts again from its reset step.
-        Common.WorkNum = 0
+        NorleNix.Common.WorkNum = 0
     End Sub
 
     Private Sub MenuExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuExit.Click
@@ -121,14 +121,14 @@ Public Class FrmMain
 
     Private Sub FrmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' No exit while a configuration write runs.
-        If Common.ExitLocked Then
+        If NorleNix.Common.ExitLocked Then
             e.Cancel = True
             Return
         End If
         Timer1.Stop()
-        If Common.fr IsNot Nothing Then Common.fr.Close()
-        Common.fr = Nothing
-        Common.COM.Close()
+        If NorleNix.Common.fr IsNot Nothing Then NorleNix.Common.fr.Close()
+        NorleNix.Common.fr = Nothing
+        NorleNix.Common.COM.Close()
     End Sub
 
 End Class

@@ -24,12 +24,13 @@ Public Class SharedTests
     <Fact>
     Public Sub EditorScalesBetweenTrackAndShownValue()
         Dim ed As New EditConfig_
+        ed.CNTScale = 10
         ed.CNumPoint = 1
         ed.CTrackMax = 1000
-        ed.CNumMax = 100
         ed.CValue = 255
-        Assert.Equal(255L, ed.CValue)
-        Assert.Contains("25.5", ed.CView)
+        Assert.Equal(25.5D, Find(Of NumericUpDown)(ed, "NumericUpDown1").Value)
+        Find(Of NumericUpDown)(ed, "NumericUpDown1").Value = 12.3D
+        Assert.Equal(123L, ed.CValue)
     End Sub
 
 End Class

@@ -1,7 +1,7 @@
-' Stand-in for the type of Common.TCPClient, the Modbus TCP link. Nothing in the program selects
+' Stand-in for ModbusTcpClient, the type of Common.TCPClient, the Modbus TCP link. Nothing in the program selects
 ' TCP (Common.TCP_IP stays False), so it holds only the members the transfer code calls and is
 ' never connected. Compiled into NorleNix, beside Common that declares the field.
-Public Class TCPClient
+Public Class ModbusTcpClient
 
     Public Connected As Boolean
     Public ReadSuccess As Boolean
