@@ -10,9 +10,6 @@ Public Class FrmMain
     ''' <summary>The main window's resources per NorleNix.Common.Language.</summary>
     Private ReadOnly Cultures() As String = {"zh-CN", "zh-TW", "en"}
 
-    ''' <summary>Set while a cycle runs; its transfers pump events, so the timer can tick inside.</summary>
-    Private CycleBusy As Boolean
-
     Public Shared Function SettingsFile() As String
         Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "HEM750Main.ini")
     End Function
@@ -50,21 +47,31 @@ Public Class FrmMain
         ' Only one controller: HEM750.New loads the defaults.
         CurrentContr = New HEM750.HEM750(InitValue(0))
         CurrentContr.LoadTree(TreeView1)
+    End Sub
+
+    Private Sub FrmMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Timer1.Start()
     End Sub
 
-    Private Sub ShowMessage(ByVal msg As String)
+    Friend Sub ShowMessage(ByVal msg As String)
         MsgBox(msg, MsgBoxStyle.Information)
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        If CycleBusy Then Return
-        CycleBusy = True
+        ' The timer rests while a cycle runs: its transfers pump events, and under Mono a tick
+        ' that is due while its own handler still runs keeps those events coming.
+        Timer1.Stop()
         Try
             CurrentContr.Main_Cycle()
         Finally
-            CycleBusy = False
+            Timer1.Start()
         End Try
+    End Sub
+
+    Private Sub FrmMain_MdiChildActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MdiChildActivate
+        ' A maximized page fills the window; sizing it to its content as well keeps Mono laying it
+        ' out again and again, and then nothing paints and the transfers' DoEvents never return.
+        If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.AutoSize = False
     End Sub
 
     Private Sub TreeView1_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect

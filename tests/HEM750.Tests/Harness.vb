@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Threading
 
 ''' <summary>
 ''' Test plumbing: one controller and an MDI window as the program has them, pages opened as the
@@ -8,8 +7,10 @@ Imports System.Threading
 Public Module Harness
 
     Private devDir As String
-    Private ctl As Global.HEM750.HEM750
-    Private mdi As Form
+    Private main As HEM750Main.FrmMain
+
+    ''' <summary>The work loop's messages, as the main window would show them.</summary>
+    Public Messages As New List(Of String)
 
     Public Function RepoRoot() As String
         Dim d As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
@@ -19,18 +20,29 @@ Public Module Harness
         Return d.FullName
     End Function
 
-    ''' <summary>The one controller, created as the program creates it, with the MDI window.</summary>
-    Public Function Controller() As Global.HEM750.HEM750
-        If ctl Is Nothing Then
-            mdi = New Form With {.IsMdiContainer = True}
-            mdi.Show()
-            Common.Frm_MDI = mdi
-            Common.TopLable = New Label
-            Common.LableModeName = New Label
-            Common.ProgressBar = New ProgressBar
-            ctl = New Global.HEM750.HEM750("HEM750")
+    ''' <summary>
+    ''' The main window as the program starts it (default settings), with its timer stopped so
+    ''' that RunUntil runs the cycles, and its messages recorded instead of shown.
+    ''' </summary>
+    Public Function MainWindow() As HEM750Main.FrmMain
+        If main Is Nothing Then
+            File.Delete(HEM750Main.FrmMain.SettingsFile)
+            main = New HEM750Main.FrmMain
+            main.Show()
+            Do Until main.Timer1.Enabled
+                Application.DoEvents()
+            Loop
+            main.Timer1.Stop()
+            RemoveHandler Common.Ev_MsgboxShow, AddressOf main.ShowMessage
+            AddHandler Common.Ev_MsgboxShow, AddressOf Messages.Add
         End If
-        Return ctl
+        Return main
+    End Function
+
+    ''' <summary>The one controller the main window created.</summary>
+    Public Function Controller() As Global.HEM750.HEM750
+        MainWindow()
+        Return CType(HEM750Main.CurrentContr, Global.HEM750.HEM750)
     End Function
 
     ''' <summary>Opens the page of a tree key through TreeViewEvents and returns it.</summary>
