@@ -5,7 +5,6 @@ Public Class DeviceTests
 
     Public Sub New()
         StartDevice("3650=1234", "4305=7")
-        RunUntil(Function() Not Common.Com_Err, 1)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -83,7 +83,8 @@ Public Module Harness
         If Common.COM.IsOpen Then Common.COM.Close()
         Common.COM.PortName = port
         Common.WorkNum = 0
-        Controller()
+        ' The loop's reset step, then one poll: the link is up and nothing is pending.
+        RunUntil(Function() False, 2)
     End Sub
 
     Public Sub StopDevice()

@@ -1,0 +1,88 @@
+Imports System.IO
+Imports UserControl
+
+''' <summary>The main window's jobs, as a person starts them from the menu.</summary>
+<Collection("device")>
+Public Class StartTests
+    Implements IDisposable
+
+    Public Sub New()
+        StartDevice("4305=4")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        StopDevice()
+    End Sub
+
+    Private Function PumpCylinders() As EditConfig_
+        Return Find(Of EditConfig_)(OpenPage("柱塞泵设置"), "EditConfig_1")
+    End Function
+
+    <Fact>
+    Public Sub WindowOpensWithTheTreeAndTheFirstPage()
+        Dim main = MainWindow()
+        Controller().LoadTree(main.TreeView1)
+        Assert.Equal("Frm_Module", Common.fr.GetType().Name)
+        Assert.Equal(main.TreeView1.Nodes(0).Text, Common.TopLable.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ReadThenWriteConfigurationGoesThroughThePage()
+        PumpCylinders()
+        MainWindow().MenuRead.PerformClick()
+        Assert.True(RunUntil(Function() Not Common.ComCmd.RConfig AndAlso Common.ReadValueFlag))
+        Assert.Equal(4L, PumpCylinders().CValue)
+
+        PumpCylinders().CValue = 5
+        MainWindow().MenuWrite.PerformClick()
+        Assert.True(RunUntil(Function() Not Common.ComCmd.WConfig))
+        Assert.Equal(5, DeviceValue("4305"))
+    End Sub
+
+    <Fact>
+    Public Sub SavedFileRestoresAnEditedValue()
+        Dim f As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".hgm")
+        PumpCylinders().CValue = 5
+        Assert.True(Controller().SaveFile(f))
+        PumpCylinders().CValue = 3
+        ClosePage()
+        PumpCylinders()
+        Assert.True(Controller().LoadFile(f))
+        Assert.Equal(5L, PumpCylinders().CValue)
+    End Sub
+
+    <Fact>
+    Public Sub LanguageSwitchRenamesTheTree()
+        Dim main = MainWindow()
+        Dim chinese As String = main.TreeView1.Nodes(0).Text
+        main.MenuLangE.PerformClick()
+        Dim english As String = main.TreeView1.Nodes(0).Text
+        main.MenuLangC.PerformClick()
+        Assert.NotEqual(chinese, english)
+        Assert.Equal(Common._Language.Chinese, Common.Language)
+    End Sub
+
+    <Fact>
+    Public Sub WrongPasswordStopsAWrite()
+        Poke("2303=5")
+        PumpCylinders().CValue = 5
+        ' Answers the password dialog with a wrong password, and closes the message it brings.
+        Dim answer As New Timer With {.Interval = 200}
+        AddHandler answer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                        If TypeOf f Is NorleNix.InPW Then
+                                            Find(Of TextBox)(f, "PasswordTextBox").Text = "wrong"
+                                            Find(Of Button)(f, "OK").PerformClick()
+                                        ElseIf f.Modal Then
+                                            f.Close()
+                                        End If
+                                    Next
+                                End Sub
+        answer.Start()
+        MainWindow().MenuWrite.PerformClick()
+        Assert.True(RunUntil(Function() Not Common.ComCmd.WConfig))
+        answer.Stop()
+        Assert.NotEqual(5, DeviceValue("4305"))
+    End Sub
+
+End Class
