@@ -88,7 +88,7 @@ Public Class Common
     Public Shared TCP_IP As Boolean
     Public Shared TestConnect As Boolean
     ''' <summary>The TCP link's client; nothing selects TCP, so it stays Nothing.</summary>
-    Public Shared TCPClient As TCPClient
+    Public Shared TCPClient As ModbusTcpClient
     Public Shared YzCode As Byte
     Public Shared Com_Err As Boolean = True
     Public Shared Com_Hold As Boolean
@@ -142,9 +142,12 @@ Public Class Common
         End If
     End Sub
 
+    ''' <summary>The work loop's result messages; the main window shows them.</summary>
+    Public Shared Event Ev_MsgboxShow As De_MsgboxShow
+
     Public Shared Sub MsgboxShow(ByVal msg As String)
         debugPrint(msg)
-        MsgBox(msg, MsgBoxStyle.Information)
+        RaiseEvent Ev_MsgboxShow(msg)
     End Sub
 
     Public Shared Sub ExitButtonShow(ByVal flag As Boolean)
