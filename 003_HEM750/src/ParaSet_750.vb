@@ -502,4 +502,78 @@ Module ParaSet_750
     Public ClockType_E() As String = {
         "Mode 0", "Mode 1"}
 
+    ' Power-on mode (2300 上电模式). Default 0; the code gives no other value or name. 2 entries.
+    Public 上电模式_C() As String = {
+        "模式0", "模式1"}
+    Public 上电模式_TW() As String = {
+        "模式0", "模式1"}
+    Public 上电模式_E() As String = {
+        "Mode 0", "Mode 1"}
+
+    ' Controller language (2300 语言选择). Default 0; the code names no language code. 2 entries.
+    Public 语言选择_C() As String = {
+        "语言0", "语言1"}
+    Public 语言选择_TW() As String = {
+        "語言0", "語言1"}
+    Public 语言选择_E() As String = {
+        "Language 0", "Language 1"}
+
+    ' RS485 baud rate (2300 RS485_1/2波特率). 5 entries: a comment in Initvalue_750 lists the codes
+    ' 0 9600, 1 14400, 2 19200, 3 38400, 4 4800; RS485_1 defaults to 4.
+    Public 波特率_C() As String = {
+        "9600", "14400", "19200", "38400", "4800"}
+    Public 波特率_TW() As String = {
+        "9600", "14400", "19200", "38400", "4800"}
+    Public 波特率_E() As String = {
+        "9600", "14400", "19200", "38400", "4800"}
+
+    ' RS485 parity (2300 RS485_1/2校验位). Default 0; the code names no code. 3 entries.
+    Public 校验位_C() As String = {
+        "校验0", "校验1", "校验2"}
+    Public 校验位_TW() As String = {
+        "校驗0", "校驗1", "校驗2"}
+    Public 校验位_E() As String = {
+        "Parity 0", "Parity 1", "Parity 2"}
+
+    ' RS485 stop bits (2300 RS485_1/2停止位). Default 0; the code names no code. 2 entries.
+    Public 停止位_C() As String = {
+        "停止位0", "停止位1"}
+    Public 停止位_TW() As String = {
+        "停止位0", "停止位1"}
+    Public 停止位_E() As String = {
+        "Stop Bits 0", "Stop Bits 1"}
+
+    ' Active type of an input (3500 输入口n有效类型). Defaults 0; the code names none. 2 entries.
+    Public 输入有效类型_C() As String = {
+        "类型0", "类型1"}
+    Public 输入有效类型_TW() As String = {
+        "類型0", "類型1"}
+    Public 输入有效类型_E() As String = {
+        "Type 0", "Type 1"}
+
+    ' Active range of an input (3500 输入口n有效范围). Defaults 0; the code names none. 4 entries.
+    Public 输入有效范围_C() As String = {
+        "范围0", "范围1", "范围2", "范围3"}
+    Public 输入有效范围_TW() As String = {
+        "範圍0", "範圍1", "範圍2", "範圍3"}
+    Public 输入有效范围_E() As String = {
+        "Range 0", "Range 1", "Range 2", "Range 3"}
+
+    ' Speed-adjust stable object (4000 调速稳定对象). Default 0; the code names none. 2 entries.
+    Public 调速稳定对象_C() As String = {
+        "对象0", "对象1"}
+    Public 调速稳定对象_TW() As String = {
+        "對象0", "對象1"}
+    Public 调速稳定对象_E() As String = {
+        "Object 0", "Object 1"}
+
+    ' Speed-adjust interface (4000 调速接口类型). Default 0; the page has GOV voltage and speed relay
+    ' settings, but the code does not say which code is which. 2 entries.
+    Public 调速接口类型_C() As String = {
+        "类型0", "类型1"}
+    Public 调速接口类型_TW() As String = {
+        "類型0", "類型1"}
+    Public 调速接口类型_E() As String = {
+        "Type 0", "Type 1"}
+
 End Module
