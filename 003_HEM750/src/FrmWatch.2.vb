@@ -48,35 +48,35 @@ Partial Public Class frmWatch
     ''' RemoteControl code. Setting the flag to 1 and WorkNum to 8 here means these handlers never
     ''' clear them.
     ''' </summary>
-    Private Sub Label123_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label123_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label123.Click
         RemoteContorlFlag = 1
         ' The code is the only value that tells these buttons apart, so each handler must keep a
         ' distinct one.
         ComCmd.RemoteControl = 6
         WorkNum = 8
     End Sub
-    Private Sub Label124_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label124_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label124.Click
         RemoteContorlFlag = 1
         ComCmd.RemoteControl = 11
         WorkNum = 8
     End Sub
 
-    Private Sub Label125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label125.Click
         RemoteContorlFlag = 1
         ComCmd.RemoteControl = 12
         WorkNum = 8
     End Sub
-    Private Sub Label126_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label126_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label126.Click
         RemoteContorlFlag = 1
         ComCmd.RemoteControl = 16
         WorkNum = 8
     End Sub
-    Private Sub Label157_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label157_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label157.Click
         RemoteContorlFlag = 1
         ComCmd.RemoteControl = 17
         WorkNum = 8
     End Sub
-    Private Sub Label158_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label158_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label158.Click
         RemoteContorlFlag = 1
         ComCmd.RemoteControl = 13
         WorkNum = 8
@@ -85,7 +85,7 @@ Partial Public Class frmWatch
     ''' The image is set through sender rather than a named control, so one handler can serve any
     ''' PictureBox. CType throws InvalidCastException if it is wired to any other control type.
     ''' </summary>
-    Private Sub PictureBox1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
         Dim pic As PictureBox = CType(sender, PictureBox)
         ' The pressed image stays until the matching MouseUp handler puts back the normal image
         ' from the same resource pair.
@@ -95,57 +95,57 @@ Partial Public Class frmWatch
     ''' This must restore the image of the same pair as its MouseDown handler, here open and
     ''' open_down. Otherwise the button keeps showing a mismatched state after release.
     ''' </summary>
-    Private Sub PictureBox1_MouseUp(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox1_MouseUp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.MouseUp
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.Image = My.Resources.open
     End Sub
-    Private Sub PictureBox3_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox3_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseDown
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.Image = My.Resources.ThroUU_down
     End Sub
 
-    Private Sub PictureBox3_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox3_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseUp
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.Image = My.Resources.ThroUU
     End Sub
 
-    Private Sub PictureBox5_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox5_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox5.MouseDown
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.Image = My.Resources.ThroDD_down
     End Sub
 
-    Private Sub PictureBox5_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox5_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox5.MouseUp
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.Image = My.Resources.ThroDD
     End Sub
 
-    Private Sub PictureBox7_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox7_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox7.MouseDown
         Dim pic As PictureBox = CType(sender, PictureBox)
         ' The leading underscore is part of the resource property name and must match it exactly.
         pic.Image = My.Resources._stop_down
     End Sub
 
-    Private Sub PictureBox7_MouseUp(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox7_MouseUp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox7.MouseUp
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.Image = My.Resources._stop
     End Sub
 
-    Private Sub PictureBox9_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox9_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox9.MouseDown
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.Image = My.Resources.ThroU_down
     End Sub
 
-    Private Sub PictureBox9_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox9_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox9.MouseUp
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.Image = My.Resources.ThroU
     End Sub
 
-    Private Sub PictureBox11_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox11_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox11.MouseDown
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.Image = My.Resources.ThroD_down
     End Sub
 
-    Private Sub PictureBox11_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox11_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox11.MouseUp
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.Image = My.Resources.ThroD
     End Sub
@@ -154,53 +154,53 @@ Partial Public Class frmWatch
     ''' PictureBox13, 15, 17 and 23 all share the blue and blue_down pair, so a change to those
     ''' resources changes all four buttons.
     ''' </summary>
-    Private Sub PictureBox13_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox13_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox13.MouseDown
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.Image = My.Resources.blue_down
     End Sub
 
-    Private Sub PictureBox13_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox13_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox13.MouseUp
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.Image = My.Resources.blue
     End Sub
 
-    Private Sub PictureBox15_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox15_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox15.MouseDown
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.Image = My.Resources.blue_down
     End Sub
 
-    Private Sub PictureBox15_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox15_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox15.MouseUp
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.Image = My.Resources.blue
     End Sub
 
-    Private Sub PictureBox17_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox17_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox17.MouseDown
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.Image = My.Resources.blue_down
     End Sub
 
-    Private Sub PictureBox17_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox17_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox17.MouseUp
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.Image = My.Resources.blue
     End Sub
 
 
-    Private Sub PictureBox21_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox21_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox21.MouseDown
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.Image = My.Resources.RedBtn_Down
     End Sub
 
-    Private Sub PictureBox21_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox21_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox21.MouseUp
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.Image = My.Resources.RedBtn
     End Sub
 
-    Private Sub PictureBox23_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox23_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox23.MouseDown
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.Image = My.Resources.blue_down
     End Sub
 
-    Private Sub PictureBox23_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox23_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox23.MouseUp
         Dim pic As PictureBox = CType(sender, PictureBox)
         pic.Image = My.Resources.blue
     End Sub
