@@ -105,7 +105,7 @@ Partial Public Class frmWatch
         Label112.Text = GetPressMPaValue(RealTimeData(Monitor.传感器10数值_156), 0, False)
         Label110.Text = GetMonitorValue(RealTimeData(Monitor.出口流量_215), 0, " L/min")
         Label108.Text = CU16toInt32(RealTimeData(Monitor.本次开机流量_高位_217), RealTimeData(Monitor.本次开机流量_低位_216)) & " L"
-        Label106.Text = GetTempValue(RealTimeData(Monitor.传感器8数值_148), 0)
+        Label106.Text = GetTempValue(RealTimeData(Monitor.传感器8数值_152), 0)
         Label92.Text = GetPressMPaValue(RealTimeData(Monitor.传感器4数值_144), 0, False)
 
         '------------------变速箱------------------------
