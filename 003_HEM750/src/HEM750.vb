@@ -130,6 +130,7 @@ Public Class HEM750
                 TV.Nodes.Add("模块校准", "模块校准")
                 With TV.Nodes("模块校准").Nodes
                     .Add("日期/时间及累计数据", "日期/时间及累计数据")
+                    .Add("数据校准", "数据校准")
                 End With
 
             Case _Language.TAIWANESE
@@ -211,6 +212,7 @@ Public Class HEM750
                 TV.Nodes.Add("模块校准", "模塊校準")
                 With TV.Nodes("模块校准").Nodes
                     .Add("日期/时间及累计数据", "日期/時間及累計數據")
+                    .Add("数据校准", "數據校準")
                 End With
             Case Else
                 TV.Nodes.Add("模块配置", "Module Set")
@@ -292,6 +294,7 @@ Public Class HEM750
                 TV.Nodes.Add("模块校准", "Module Calibrate")
                 With TV.Nodes("模块校准").Nodes
                     .Add("日期/时间及累计数据", "Data/Time and Accumulation")
+                    .Add("数据校准", "Data Calibrate")
                 End With
 
         End Select
