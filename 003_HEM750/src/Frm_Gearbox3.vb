@@ -1,0 +1,259 @@
+Imports NorleNix.Common
+
+Public Class Frm_Gearbox3
+    ''' <summary>
+    ''' ReadValueFlag decides the direction of the sync: load the controls from the table, or store
+    ''' the controls into it.
+    ''' </summary>
+    Private Sub Frm_Gearbox3_EnabledChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
+        If ReadValueFlag Then
+            ReadValue()
+        Else
+            WriteValue()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Syncing happens only when the form becomes visible; hiding it does nothing here.
+    ''' </summary>
+    Private Sub Frm_Gearbox3_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Me.Visible Then
+            If ReadValueFlag Then
+                ReadValue()
+            Else
+                WriteValue()
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Closing always stores the current control values, whatever ReadValueFlag holds.
+    ''' </summary>
+    Private Sub Frm_Gearbox3_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        WriteValue()
+    End Sub
+
+    ''' <summary>
+    ''' Items must be added before ReadValue, or the stored indices have no items to select and the
+    ''' assignments throw.
+    ''' </summary>
+    Private Sub Frm_Gearbox3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddComboItem(ComboBox1, SensorAction_C, SensorAction_TW, SensorAction_E)
+        AddComboItem(ComboBox2, SensorAction_C, SensorAction_TW, SensorAction_E)
+        AddComboItem(ComboBox3, SensorAction_C, SensorAction_TW, SensorAction_E)
+        AddComboItem(ComboBox4, SensorAction_C, SensorAction_TW, SensorAction_E)
+        AddComboItem(ComboBox5, SensorAction_C, SensorAction_TW, SensorAction_E)
+
+        Linguister()
+        ReadValue()
+    End Sub
+
+    ''' <summary>
+    ''' Gear k uses table slots 56 + 5(k - 1) to 60 + 5(k - 1) in the order enable, action,
+    ''' pressure, return, delay; this page holds gears 1 to 5, slots 56 to 80.
+    ''' </summary>
+    Private Sub ReadValue()
+        Try
+            CheckBox1.Checked = IIf(BigConfig_4100.ConfigList(56).IndataValue = 1, True, False)
+            ComboBox1.SelectedIndex = BigConfig_4100.ConfigList(57).IndataValue
+            EditConfig_1.CValue = BigConfig_4100.ConfigList(58).IndataValue
+            EditConfig_2.CValue = BigConfig_4100.ConfigList(59).IndataValue
+            EditConfig_3.CValue = BigConfig_4100.ConfigList(60).IndataValue
+
+            CheckBox2.Checked = IIf(BigConfig_4100.ConfigList(61).IndataValue = 1, True, False)
+            ComboBox2.SelectedIndex = BigConfig_4100.ConfigList(62).IndataValue
+            EditConfig_4.CValue = BigConfig_4100.ConfigList(63).IndataValue
+            EditConfig_5.CValue = BigConfig_4100.ConfigList(64).IndataValue
+            EditConfig_6.CValue = BigConfig_4100.ConfigList(65).IndataValue
+
+            CheckBox3.Checked = IIf(BigConfig_4100.ConfigList(66).IndataValue = 1, True, False)
+            ComboBox3.SelectedIndex = BigConfig_4100.ConfigList(67).IndataValue
+            EditConfig_7.CValue = BigConfig_4100.ConfigList(68).IndataValue
+            EditConfig_8.CValue = BigConfig_4100.ConfigList(69).IndataValue
+            EditConfig_9.CValue = BigConfig_4100.ConfigList(70).IndataValue
+
+            CheckBox4.Checked = IIf(BigConfig_4100.ConfigList(71).IndataValue = 1, True, False)
+            ComboBox4.SelectedIndex = BigConfig_4100.ConfigList(72).IndataValue
+            EditConfig_10.CValue = BigConfig_4100.ConfigList(73).IndataValue
+            EditConfig_11.CValue = BigConfig_4100.ConfigList(74).IndataValue
+            EditConfig_12.CValue = BigConfig_4100.ConfigList(75).IndataValue
+
+            CheckBox5.Checked = IIf(BigConfig_4100.ConfigList(76).IndataValue = 1, True, False)
+            ComboBox5.SelectedIndex = BigConfig_4100.ConfigList(77).IndataValue
+            EditConfig_13.CValue = BigConfig_4100.ConfigList(78).IndataValue
+            EditConfig_14.CValue = BigConfig_4100.ConfigList(79).IndataValue
+            EditConfig_15.CValue = BigConfig_4100.ConfigList(80).IndataValue
+        Catch err As Exception
+            MsgBox(err.Message & vbCr & "Error:" & Me.Name & ".ReadValue", MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    Private Sub WriteValue()
+        Try
+            BigConfig_4100.ConfigList(56).IndataValue = IIf(CheckBox1.Checked, 1, 0)
+            BigConfig_4100.ConfigList(57).IndataValue = ComboBox1.SelectedIndex
+            BigConfig_4100.ConfigList(58).IndataValue = EditConfig_1.CValue
+            BigConfig_4100.ConfigList(59).IndataValue = EditConfig_2.CValue
+            BigConfig_4100.ConfigList(60).IndataValue = EditConfig_3.CValue
+
+            BigConfig_4100.ConfigList(61).IndataValue = IIf(CheckBox2.Checked, 1, 0)
+            BigConfig_4100.ConfigList(62).IndataValue = ComboBox2.SelectedIndex
+            BigConfig_4100.ConfigList(63).IndataValue = EditConfig_4.CValue
+            BigConfig_4100.ConfigList(64).IndataValue = EditConfig_5.CValue
+            BigConfig_4100.ConfigList(65).IndataValue = EditConfig_6.CValue
+
+            BigConfig_4100.ConfigList(66).IndataValue = IIf(CheckBox3.Checked, 1, 0)
+            BigConfig_4100.ConfigList(67).IndataValue = ComboBox3.SelectedIndex
+            BigConfig_4100.ConfigList(68).IndataValue = EditConfig_7.CValue
+            BigConfig_4100.ConfigList(69).IndataValue = EditConfig_8.CValue
+            BigConfig_4100.ConfigList(70).IndataValue = EditConfig_9.CValue
+
+            BigConfig_4100.ConfigList(71).IndataValue = IIf(CheckBox4.Checked, 1, 0)
+            BigConfig_4100.ConfigList(72).IndataValue = ComboBox4.SelectedIndex
+            BigConfig_4100.ConfigList(73).IndataValue = EditConfig_10.CValue
+            BigConfig_4100.ConfigList(74).IndataValue = EditConfig_11.CValue
+            BigConfig_4100.ConfigList(75).IndataValue = EditConfig_12.CValue
+
+            BigConfig_4100.ConfigList(76).IndataValue = IIf(CheckBox5.Checked, 1, 0)
+            BigConfig_4100.ConfigList(77).IndataValue = ComboBox5.SelectedIndex
+            BigConfig_4100.ConfigList(78).IndataValue = EditConfig_13.CValue
+            BigConfig_4100.ConfigList(79).IndataValue = EditConfig_14.CValue
+            BigConfig_4100.ConfigList(80).IndataValue = EditConfig_15.CValue
+        Catch err As Exception
+            MsgBox(err.Message & vbCr & "Error:" & Me.Name & ".WriteValue", MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Labels follow NorleNix.Common.Language: Chinese and TradChinese get their own text, and any
+    ''' other value gets English.
+    ''' </summary>
+    Private Sub Linguister()
+        If NorleNix.Common.Language = NorleNix.Common._Language.Chinese Then
+            GroupBox1.Text = "挡位保护1"
+            CheckBox1.Text = "1挡保护"
+            Label1.Text = "报警动作"
+            EditConfig_1.CName = "压力值"
+            EditConfig_2.CName = "返回值"
+            EditConfig_3.CName = "延时值"
+
+            CheckBox2.Text = "2挡保护"
+            Label2.Text = "报警动作"
+            EditConfig_4.CName = "压力值"
+            EditConfig_5.CName = "返回值"
+            EditConfig_6.CName = "延时值"
+
+            CheckBox3.Text = "3挡保护"
+            Label3.Text = "报警动作"
+            EditConfig_7.CName = "压力值"
+            EditConfig_8.CName = "返回值"
+            EditConfig_9.CName = "延时值"
+
+            CheckBox4.Text = "4挡保护"
+            Label4.Text = "报警动作"
+            EditConfig_10.CName = "压力值"
+            EditConfig_11.CName = "返回值"
+            EditConfig_12.CName = "延时值"
+
+            CheckBox5.Text = "5挡保护"
+            Label5.Text = "报警动作"
+            EditConfig_13.CName = "压力值"
+            EditConfig_14.CName = "返回值"
+            EditConfig_15.CName = "延时值"
+        ElseIf NorleNix.Common.Language = NorleNix.Common._Language.TradChinese Then
+            GroupBox1.Text = "擋位保護1"
+            CheckBox1.Text = "1擋保護"
+            Label1.Text = "報警動作"
+            EditConfig_1.CName = "壓力值"
+            EditConfig_2.CName = "返回值"
+            EditConfig_3.CName = "延時值"
+
+            CheckBox2.Text = "2擋保護"
+            Label2.Text = "報警動作"
+            EditConfig_4.CName = "壓力值"
+            EditConfig_5.CName = "返回值"
+            EditConfig_6.CName = "延時值"
+
+            CheckBox3.Text = "3擋保護"
+            Label3.Text = "報警動作"
+            EditConfig_7.CName = "壓力值"
+            EditConfig_8.CName = "返回值"
+            EditConfig_9.CName = "延時值"
+
+            CheckBox4.Text = "4擋保護"
+            Label4.Text = "報警動作"
+            EditConfig_10.CName = "壓力值"
+            EditConfig_11.CName = "返回值"
+            EditConfig_12.CName = "延時值"
+
+            CheckBox5.Text = "5擋保護"
+            Label5.Text = "報警動作"
+            EditConfig_13.CName = "壓力值"
+            EditConfig_14.CName = "返回值"
+            EditConfig_15.CName = "延時值"
+        Else
+            GroupBox1.Text = "Gear Protect 1"
+            CheckBox1.Text = "Gear 1 Protect"
+            Label1.Text = "Action"
+            EditConfig_1.CName = "Pressure"
+            EditConfig_2.CName = "Return"
+            EditConfig_3.CName = "Delay"
+
+            CheckBox2.Text = "Gear 2 Protect"
+            Label2.Text = "Action"
+            EditConfig_4.CName = "Pressure"
+            EditConfig_5.CName = "Return"
+            EditConfig_6.CName = "Delay"
+
+            CheckBox3.Text = "Gear 3 Protect"
+            Label3.Text = "Action"
+            EditConfig_7.CName = "Pressure"
+            EditConfig_8.CName = "Return"
+            EditConfig_9.CName = "Delay"
+
+            CheckBox4.Text = "Gear 4 Protect"
+            Label4.Text = "Action"
+            EditConfig_10.CName = "Pressure"
+            EditConfig_11.CName = "Return"
+            EditConfig_12.CName = "Delay"
+
+            CheckBox5.Text = "Gear 5 Protect"
+            Label5.Text = "Action"
+            EditConfig_13.CName = "Pressure"
+            EditConfig_14.CName = "Return"
+            EditConfig_15.CName = "Delay"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Each alarm's panel is enabled only while its checkbox is ticked; the stored values are kept
+    ''' either way.
+    ''' </summary>
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        Panel2.Enabled = CheckBox1.Checked
+    End Sub
+
+    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
+        Panel3.Enabled = CheckBox2.Checked
+    End Sub
+
+    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
+        Panel4.Enabled = CheckBox3.Checked
+    End Sub
+
+    Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.CheckedChanged
+        Panel5.Enabled = CheckBox4.Checked
+    End Sub
+
+    Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.CheckedChanged
+        Panel6.Enabled = CheckBox5.Checked
+    End Sub
+
+    ''' <summary>
+    ''' Moving focus off the combo boxes means a mouse-wheel turn after the pointer leaves cannot
+    ''' change their selection.
+    ''' </summary>
+    Private Sub ComboBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.MouseLeave, ComboBox2.MouseLeave, ComboBox3.MouseLeave, ComboBox4.MouseLeave, ComboBox5.MouseLeave
+        Me.CheckBox1.Focus()
+    End Sub
+End Class
