@@ -66,14 +66,17 @@ Public Class StartTests
     Public Sub WrongPasswordStopsAWrite()
         Poke("2303=5")
         PumpCylinders().CValue = 5
-        ' Answers the password dialog with a wrong password, and closes the message it brings.
+        ' Answers the password dialog with a wrong password, and closes the message it brings
+        ' (the click runs outside the tick, so the tick can close that message).
+        Dim answered As Boolean
         Dim answer As New Timer With {.Interval = 200}
         AddHandler answer.Tick, Sub()
                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        If TypeOf f Is NorleNix.InPW Then
+                                        If TypeOf f Is NorleNix.InPW AndAlso Not answered Then
+                                            answered = True
                                             Find(Of TextBox)(f, "PasswordTextBox").Text = "wrong"
-                                            Find(Of Button)(f, "OK").PerformClick()
-                                        ElseIf f.Modal Then
+                                            f.BeginInvoke(New Action(AddressOf Find(Of Button)(f, "OK").PerformClick))
+                                        ElseIf f.Modal AndAlso Not TypeOf f Is NorleNix.InPW Then
                                             f.Close()
                                         End If
                                     Next
