@@ -98,7 +98,6 @@ Partial Public Class Frm_Calibrate_VoltCurrent
         Btn_All_1.Enabled = False
 
         Btn_21.Enabled = False
-        Btn_22.Enabled = False
         Btn_23.Enabled = False
         Btn_Init_2.Enabled = False
         Btn_All_2.Enabled = False

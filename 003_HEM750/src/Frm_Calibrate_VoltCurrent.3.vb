@@ -43,7 +43,6 @@ Partial Public Class Frm_Calibrate_VoltCurrent
             Btn_Init_1.Enabled = True
             Btn_All_1.Enabled = True
             Btn_21.Enabled = True
-            Btn_22.Enabled = True
             Btn_23.Enabled = True
             Btn_Init_2.Enabled = True
             Btn_All_2.Enabled = True
