@@ -30,7 +30,6 @@ Module ParaSet_750
         读历史记录成功 = 9
         读取配置完成 = 10
         输入传感器名称 = 50
-        输入维护名称 = 55
     End Enum
 
     ' 56 entries (0 to 55): the highest fixed index is 55 (Frm_Maintain). The texts of 提示 and
