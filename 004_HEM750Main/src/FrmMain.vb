@@ -58,8 +58,8 @@ Public Class FrmMain
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        ' The timer rests while a cycle runs: its transfers pump events, and under Mono a tick
-        ' that is due while its own handler still runs keeps those events coming.
+        ' The timer rests while a cycle runs: its transfers pump events, so a tick could start a
+        ' second cycle inside the first.
         Timer1.Stop()
         Try
             CurrentContr.Main_Cycle()
