@@ -5,9 +5,24 @@ Imports NorleNix.Common
 ''' (27 to 46) and the charge-fail warning (47 to 51). Opened by the EngineBatteryVoltage node.
 ''' The code states no units. Voltages are shown in 0.1 V, as the calibration page shows the
 ''' battery; alarm set and return values as 0.1 % of the rated voltage, which fits their defaults
-''' (1200 and 850 against 240).
+''' (1200 and 850 against 240). Frm_Engine_Volt1 shows battery 2 through this page.
 ''' </summary>
 Public Class Frm_Engine_Volt
+
+    ''' <summary>Slot of the battery's rated voltage in BigConfig_2100; its alarms follow.</summary>
+    Protected Overridable ReadOnly Property First() As Integer
+        Get
+            Return 26
+        End Get
+    End Property
+
+    ''' <summary>The battery's number in the captions. Only battery 1 has the charge-fail warning.</summary>
+    Protected Overridable ReadOnly Property Battery() As Integer
+        Get
+            Return 1
+        End Get
+    End Property
+
     Private Sub Frm_Engine_Volt_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.EnabledChanged
         If ReadValueFlag Then
             ReadValue()
@@ -50,37 +65,38 @@ Public Class Frm_Engine_Volt
     ''' </summary>
     Private Sub ReadValue()
         Try
-            EditConfig_1.CValue = BigConfig_2100.ConfigList(26).IndataValue
+            EditConfig_1.CValue = BigConfig_2100.ConfigList(First).IndataValue
 
-            CheckBox1.Checked = IIf(BigConfig_2100.ConfigList(27).IndataValue = 1, True, False)
-            ComboBox1.SelectedIndex = BigConfig_2100.ConfigList(28).IndataValue
-            EditConfig_2.CValue = BigConfig_2100.ConfigList(29).IndataValue
-            EditConfig_3.CValue = BigConfig_2100.ConfigList(30).IndataValue
-            EditConfig_4.CValue = BigConfig_2100.ConfigList(31).IndataValue
+            CheckBox1.Checked = IIf(BigConfig_2100.ConfigList(First + 1).IndataValue = 1, True, False)
+            ComboBox1.SelectedIndex = BigConfig_2100.ConfigList(First + 2).IndataValue
+            EditConfig_2.CValue = BigConfig_2100.ConfigList(First + 3).IndataValue
+            EditConfig_3.CValue = BigConfig_2100.ConfigList(First + 4).IndataValue
+            EditConfig_4.CValue = BigConfig_2100.ConfigList(First + 5).IndataValue
 
-            CheckBox2.Checked = IIf(BigConfig_2100.ConfigList(32).IndataValue = 1, True, False)
-            ComboBox2.SelectedIndex = BigConfig_2100.ConfigList(33).IndataValue
-            EditConfig_5.CValue = BigConfig_2100.ConfigList(34).IndataValue
-            EditConfig_6.CValue = BigConfig_2100.ConfigList(35).IndataValue
-            EditConfig_7.CValue = BigConfig_2100.ConfigList(36).IndataValue
+            CheckBox2.Checked = IIf(BigConfig_2100.ConfigList(First + 6).IndataValue = 1, True, False)
+            ComboBox2.SelectedIndex = BigConfig_2100.ConfigList(First + 7).IndataValue
+            EditConfig_5.CValue = BigConfig_2100.ConfigList(First + 8).IndataValue
+            EditConfig_6.CValue = BigConfig_2100.ConfigList(First + 9).IndataValue
+            EditConfig_7.CValue = BigConfig_2100.ConfigList(First + 10).IndataValue
 
-            CheckBox3.Checked = IIf(BigConfig_2100.ConfigList(37).IndataValue = 1, True, False)
-            ComboBox3.SelectedIndex = BigConfig_2100.ConfigList(38).IndataValue
-            EditConfig_8.CValue = BigConfig_2100.ConfigList(39).IndataValue
-            EditConfig_9.CValue = BigConfig_2100.ConfigList(40).IndataValue
-            EditConfig_10.CValue = BigConfig_2100.ConfigList(41).IndataValue
+            CheckBox3.Checked = IIf(BigConfig_2100.ConfigList(First + 11).IndataValue = 1, True, False)
+            ComboBox3.SelectedIndex = BigConfig_2100.ConfigList(First + 12).IndataValue
+            EditConfig_8.CValue = BigConfig_2100.ConfigList(First + 13).IndataValue
+            EditConfig_9.CValue = BigConfig_2100.ConfigList(First + 14).IndataValue
+            EditConfig_10.CValue = BigConfig_2100.ConfigList(First + 15).IndataValue
 
-            CheckBox4.Checked = IIf(BigConfig_2100.ConfigList(42).IndataValue = 1, True, False)
-            ComboBox4.SelectedIndex = BigConfig_2100.ConfigList(43).IndataValue
-            EditConfig_11.CValue = BigConfig_2100.ConfigList(44).IndataValue
-            EditConfig_12.CValue = BigConfig_2100.ConfigList(45).IndataValue
-            EditConfig_13.CValue = BigConfig_2100.ConfigList(46).IndataValue
+            CheckBox4.Checked = IIf(BigConfig_2100.ConfigList(First + 16).IndataValue = 1, True, False)
+            ComboBox4.SelectedIndex = BigConfig_2100.ConfigList(First + 17).IndataValue
+            EditConfig_11.CValue = BigConfig_2100.ConfigList(First + 18).IndataValue
+            EditConfig_12.CValue = BigConfig_2100.ConfigList(First + 19).IndataValue
+            EditConfig_13.CValue = BigConfig_2100.ConfigList(First + 20).IndataValue
 
-            CheckBox5.Checked = IIf(BigConfig_2100.ConfigList(47).IndataValue = 1, True, False)
-            ComboBox5.SelectedIndex = BigConfig_2100.ConfigList(48).IndataValue
-            EditConfig_14.CValue = BigConfig_2100.ConfigList(49).IndataValue
-            EditConfig_15.CValue = BigConfig_2100.ConfigList(50).IndataValue
-            EditConfig_16.CValue = BigConfig_2100.ConfigList(51).IndataValue
+            If Battery <> 1 Then Return
+            CheckBox5.Checked = IIf(BigConfig_2100.ConfigList(First + 21).IndataValue = 1, True, False)
+            ComboBox5.SelectedIndex = BigConfig_2100.ConfigList(First + 22).IndataValue
+            EditConfig_14.CValue = BigConfig_2100.ConfigList(First + 23).IndataValue
+            EditConfig_15.CValue = BigConfig_2100.ConfigList(First + 24).IndataValue
+            EditConfig_16.CValue = BigConfig_2100.ConfigList(First + 25).IndataValue
         Catch err As Exception
             MsgBox(err.Message & vbCr & "Error:" & Me.Name & ".ReadValue", MsgBoxStyle.Critical)
         End Try
@@ -88,37 +104,38 @@ Public Class Frm_Engine_Volt
 
     Private Sub WriteValue()
         Try
-            BigConfig_2100.ConfigList(26).IndataValue = EditConfig_1.CValue
+            BigConfig_2100.ConfigList(First).IndataValue = EditConfig_1.CValue
 
-            BigConfig_2100.ConfigList(27).IndataValue = IIf(CheckBox1.Checked, 1, 0)
-            BigConfig_2100.ConfigList(28).IndataValue = ComboBox1.SelectedIndex
-            BigConfig_2100.ConfigList(29).IndataValue = EditConfig_2.CValue
-            BigConfig_2100.ConfigList(30).IndataValue = EditConfig_3.CValue
-            BigConfig_2100.ConfigList(31).IndataValue = EditConfig_4.CValue
+            BigConfig_2100.ConfigList(First + 1).IndataValue = IIf(CheckBox1.Checked, 1, 0)
+            BigConfig_2100.ConfigList(First + 2).IndataValue = ComboBox1.SelectedIndex
+            BigConfig_2100.ConfigList(First + 3).IndataValue = EditConfig_2.CValue
+            BigConfig_2100.ConfigList(First + 4).IndataValue = EditConfig_3.CValue
+            BigConfig_2100.ConfigList(First + 5).IndataValue = EditConfig_4.CValue
 
-            BigConfig_2100.ConfigList(32).IndataValue = IIf(CheckBox2.Checked, 1, 0)
-            BigConfig_2100.ConfigList(33).IndataValue = ComboBox2.SelectedIndex
-            BigConfig_2100.ConfigList(34).IndataValue = EditConfig_5.CValue
-            BigConfig_2100.ConfigList(35).IndataValue = EditConfig_6.CValue
-            BigConfig_2100.ConfigList(36).IndataValue = EditConfig_7.CValue
+            BigConfig_2100.ConfigList(First + 6).IndataValue = IIf(CheckBox2.Checked, 1, 0)
+            BigConfig_2100.ConfigList(First + 7).IndataValue = ComboBox2.SelectedIndex
+            BigConfig_2100.ConfigList(First + 8).IndataValue = EditConfig_5.CValue
+            BigConfig_2100.ConfigList(First + 9).IndataValue = EditConfig_6.CValue
+            BigConfig_2100.ConfigList(First + 10).IndataValue = EditConfig_7.CValue
 
-            BigConfig_2100.ConfigList(37).IndataValue = IIf(CheckBox3.Checked, 1, 0)
-            BigConfig_2100.ConfigList(38).IndataValue = ComboBox3.SelectedIndex
-            BigConfig_2100.ConfigList(39).IndataValue = EditConfig_8.CValue
-            BigConfig_2100.ConfigList(40).IndataValue = EditConfig_9.CValue
-            BigConfig_2100.ConfigList(41).IndataValue = EditConfig_10.CValue
+            BigConfig_2100.ConfigList(First + 11).IndataValue = IIf(CheckBox3.Checked, 1, 0)
+            BigConfig_2100.ConfigList(First + 12).IndataValue = ComboBox3.SelectedIndex
+            BigConfig_2100.ConfigList(First + 13).IndataValue = EditConfig_8.CValue
+            BigConfig_2100.ConfigList(First + 14).IndataValue = EditConfig_9.CValue
+            BigConfig_2100.ConfigList(First + 15).IndataValue = EditConfig_10.CValue
 
-            BigConfig_2100.ConfigList(42).IndataValue = IIf(CheckBox4.Checked, 1, 0)
-            BigConfig_2100.ConfigList(43).IndataValue = ComboBox4.SelectedIndex
-            BigConfig_2100.ConfigList(44).IndataValue = EditConfig_11.CValue
-            BigConfig_2100.ConfigList(45).IndataValue = EditConfig_12.CValue
-            BigConfig_2100.ConfigList(46).IndataValue = EditConfig_13.CValue
+            BigConfig_2100.ConfigList(First + 16).IndataValue = IIf(CheckBox4.Checked, 1, 0)
+            BigConfig_2100.ConfigList(First + 17).IndataValue = ComboBox4.SelectedIndex
+            BigConfig_2100.ConfigList(First + 18).IndataValue = EditConfig_11.CValue
+            BigConfig_2100.ConfigList(First + 19).IndataValue = EditConfig_12.CValue
+            BigConfig_2100.ConfigList(First + 20).IndataValue = EditConfig_13.CValue
 
-            BigConfig_2100.ConfigList(47).IndataValue = IIf(CheckBox5.Checked, 1, 0)
-            BigConfig_2100.ConfigList(48).IndataValue = ComboBox5.SelectedIndex
-            BigConfig_2100.ConfigList(49).IndataValue = EditConfig_14.CValue
-            BigConfig_2100.ConfigList(50).IndataValue = EditConfig_15.CValue
-            BigConfig_2100.ConfigList(51).IndataValue = EditConfig_16.CValue
+            If Battery <> 1 Then Return
+            BigConfig_2100.ConfigList(First + 21).IndataValue = IIf(CheckBox5.Checked, 1, 0)
+            BigConfig_2100.ConfigList(First + 22).IndataValue = ComboBox5.SelectedIndex
+            BigConfig_2100.ConfigList(First + 23).IndataValue = EditConfig_14.CValue
+            BigConfig_2100.ConfigList(First + 24).IndataValue = EditConfig_15.CValue
+            BigConfig_2100.ConfigList(First + 25).IndataValue = EditConfig_16.CValue
         Catch err As Exception
             MsgBox(err.Message & vbCr & "Error:" & Me.Name & ".WriteValue", MsgBoxStyle.Critical)
         End Try
@@ -149,7 +166,7 @@ Public Class Frm_Engine_Volt
 
     Private Sub Linguister()
         If Language = _Language.Chinese Then
-            GroupBox1.Text = "发动机电池1"
+            GroupBox1.Text = "发动机电池" & Battery
             EditConfig_1.CName = "额定电压"
 
             CheckBox1.Text = "过高报警1"
@@ -182,7 +199,7 @@ Public Class Frm_Engine_Volt
             EditConfig_15.CName = "返回值"
             EditConfig_16.CName = "延时值"
         ElseIf Language = _Language.TradChinese Then
-            GroupBox1.Text = "發動機電池1"
+            GroupBox1.Text = "發動機電池" & Battery
             EditConfig_1.CName = "額定電壓"
 
             CheckBox1.Text = "過高報警1"
@@ -215,7 +232,7 @@ Public Class Frm_Engine_Volt
             EditConfig_15.CName = "返回值"
             EditConfig_16.CName = "延時值"
         Else
-            GroupBox1.Text = "Battery Voltage 1"
+            GroupBox1.Text = "Battery Voltage " & Battery
             EditConfig_1.CName = "Rated Voltage"
 
             CheckBox1.Text = "Over Alarm 1"
