@@ -81,6 +81,31 @@ Partial Public Class frmWatch
         ComCmd.RemoteControl = 13
         WorkNum = 8
     End Sub
+    Private Sub Label118_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label118.Click
+        RemoteContorlFlag = 1
+        ComCmd.RemoteControl = 1
+        WorkNum = 8
+    End Sub
+    Private Sub Label121_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label121.Click
+        RemoteContorlFlag = 1
+        ComCmd.RemoteControl = 2
+        WorkNum = 8
+    End Sub
+    Private Sub Label119_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label119.Click
+        RemoteContorlFlag = 1
+        ComCmd.RemoteControl = 3
+        WorkNum = 8
+    End Sub
+    Private Sub Label122_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label122.Click
+        RemoteContorlFlag = 1
+        ComCmd.RemoteControl = 4
+        WorkNum = 8
+    End Sub
+    Private Sub Label120_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label120.Click
+        RemoteContorlFlag = 1
+        ComCmd.RemoteControl = 5
+        WorkNum = 8
+    End Sub
     ''' <summary>
     ''' The image is set through sender rather than a named control, so one handler can serve any
     ''' PictureBox. CType throws InvalidCastException if it is wired to any other control type.

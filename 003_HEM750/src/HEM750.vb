@@ -90,6 +90,7 @@ Public Class HEM750
 
 
                     .Add("柱塞泵设置", "柱塞泵设置")
+                    .Add("燃油泵", "燃油泵")
                     .Add("输入口", "开关量输入口设置")
                     .Add("输出口", "开关量输出口设置")
                     .Add("调速设置", "调速设置")
@@ -173,6 +174,7 @@ Public Class HEM750
 
 
                     .Add("柱塞泵设置", "柱塞泵設置")
+                    .Add("燃油泵", "燃油泵")
                     .Add("输入口", "開關量輸入口設置")
                     .Add("输出口", "開關量輸出口設置")
                     .Add("调速设置", "調速設置")
@@ -256,6 +258,7 @@ Public Class HEM750
                     End With
 
                     .Add("柱塞泵设置", "Pump Set")
+                    .Add("燃油泵", "Fuel Pump")
                     .Add("输入口", "Digital Inputs Set")
                     .Add("输出口", "Relay Outputs Set")
                     .Add("调速设置", "Adjust Speed Set")

@@ -1,7 +1,7 @@
 Imports NorleNix
 ''' <summary>
 ''' Fuel pump control, block 2500 registers 608-611: enable, set value, return value and delay.
-''' No tree node opens this page; TreeViewEvents names it under the key 燃油泵.
+''' The tree's 燃油泵 node opens it.
 ''' </summary>
 Public Class frm_FuelPump
     Private Sub frm_FuelPump_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged

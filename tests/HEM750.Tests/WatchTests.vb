@@ -31,11 +31,13 @@ Public Class WatchTests
     End Sub
 
     <Fact>
-    Public Sub LiveMonitorGearUpButtonSetsTheDevicesCoil()
+    Public Sub LiveMonitorGearUpAndThrottleUpButtonsSetTheDevicesCoils()
         StartDevice()
         Dim pg As Form = OpenPage("实时监控")
         ClickLabel(Find(Of Label)(pg, "Label124"))
         Assert.True(RunUntil(Function() DeviceValue("coil10") = &HFF00))
+        ClickLabel(Find(Of Label)(pg, "Label119"))   ' 油门加
+        Assert.True(RunUntil(Function() DeviceValue("coil2") = &HFF00))
     End Sub
 
     <Fact>
