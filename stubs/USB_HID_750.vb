@@ -2,9 +2,9 @@
 ' every report fails and the transfer takes its failure path. Compiled into HEM750.
 Module USB_HID_750
 
-    ''' <summary>Sends one report; 0 means sent. No device is attached, so it is never sent.</summary>
+    ''' <summary>Sends one report; 0 means not sent. No device is attached, so it is never sent.</summary>
     Public Function WriteReport(ByVal data() As Byte) As Integer
-        Return -1
+        Return 0
     End Function
 
     ''' <summary>Reads one report into data; no device is attached, so none arrives.</summary>

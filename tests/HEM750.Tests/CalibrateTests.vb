@@ -10,7 +10,7 @@ Public Class CalibrateTests
     ''' 0-5V factor 9029 is 1000. The page is open once it shows that reading.
     ''' </summary>
     Public Sub New()
-        StartDevice("2651=2", "143=5100", "9029=1000")
+        StartDevice("2303=0", "2651=2", "143=5100", "9029=1000")
         RunUntil(Function() Not Common.Com_Err, 1)
         page = OpenPage("数据校准")
         Assert.True(RunUntil(Function() Find(Of Label)(page, "LblV_12").Text = "5.100" AndAlso Common.JZCSFlag, 200))

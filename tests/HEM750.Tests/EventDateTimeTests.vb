@@ -5,7 +5,7 @@ Public Class EventDateTimeTests
 
     Public Sub New()
         ' Three start/stop records, oldest first, on 2024-01-01, -02 and -03 at 10:00:00.
-        Dim log As New List(Of String) From {"10000=3", "10001=0"}
+        Dim log As New List(Of String) From {"2303=0", "10000=3", "10001=0"}
         For k As Integer = 0 To 2
             log.AddRange({(10002 + 4 * k) & "=" & k, (10003 + 4 * k) & "=" & (24 * 256 + 1), _
                           (10004 + 4 * k) & "=" & ((k + 1) * 256 + 10), (10005 + 4 * k) & "=0"})
