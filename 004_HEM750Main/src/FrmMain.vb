@@ -7,8 +7,22 @@ Imports System.IO
 ''' </summary>
 Public Class FrmMain
 
-    ''' <summary>The main window's resources per NorleNix.Common.Language.</summary>
-    Private ReadOnly Cultures() As String = {"zh-CN", "zh-TW", "en"}
+    ''' <summary>A cycle of the work loop runs (Timer1_Tick).</summary>
+    Private InCycle As Boolean
+    ''' <summary>Set once the window starts closing: no cycle starts after that.</summary>
+    Private ClosingStarted As Boolean
+
+    ''' <summary>
+    ''' The main window's resources for NorleNix.Common.Language: any value but the two Chinese
+    ''' ones is English, as on the pages.
+    ''' </summary>
+    Private Function Culture() As String
+        Select Case NorleNix.Common.Language
+            Case NorleNix.Common._Language.Chinese : Return "zh-CN"
+            Case NorleNix.Common._Language.TradChinese : Return "zh-TW"
+            Case Else : Return "en"
+        End Select
+    End Function
 
     Public Shared Function SettingsFile() As String
         Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "HEM750Main.ini")
@@ -43,7 +57,7 @@ Public Class FrmMain
         NorleNix.Common.LableModeName = LableModeName
         NorleNix.Common.ProgressBar = ProgressBar1
         AddHandler NorleNix.Common.Ev_MsgboxShow, AddressOf ShowMessage
-        LanguageHelper.SetLanguage(Cultures(NorleNix.Common.Language), Me)
+        LanguageHelper.SetLanguage(Culture(), Me)
         ' Only one controller: HEM750.New loads the defaults.
         CurrentContr = New HEM750.HEM750(InitValue(0))
         CurrentContr.LoadTree(TreeView1)
@@ -61,10 +75,18 @@ Public Class FrmMain
         ' The timer rests while a cycle runs: its transfers pump events, so a tick could start a
         ' second cycle inside the first.
         Timer1.Stop()
+        InCycle = True
         Try
             CurrentContr.Main_Cycle()
+            ' A Read raises ReadValueFlag just before it refreshes the open page; after that nothing
+            ' needs it. Mono's dialogs (ShowDialog, MsgBox) disable and re-enable every open form,
+            ' and a page's EnabledChanged reloads its editors from the tables while the flag is up,
+            ' so a dialog would throw the page's edits away. The same holds after an Open.
+            NorleNix.Common.ReadValueFlag = False
         Finally
-            Timer1.Start()
+            InCycle = False
+            ' A close asked for during the cycle is done now (see FrmMain_FormClosing).
+            If ClosingStarted Then Close() Else Timer1.Start()
         End Try
     End Sub
 
@@ -94,7 +116,9 @@ Public Class FrmMain
 
     Private Sub MenuOpen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuOpen.Click
         If OpenFileDialog1.ShowDialog(Me) <> DialogResult.OK Then Return
-        If Not CurrentContr.LoadFile(OpenFileDialog1.FileName) Then MsgBox(OpenFileDialog1.FileName, MsgBoxStyle.Exclamation, MenuOpen.Text)
+        Dim loaded As Boolean = CurrentContr.LoadFile(OpenFileDialog1.FileName)
+        NorleNix.Common.ReadValueFlag = False   ' the page is refreshed (see Timer1_Tick)
+        If Not loaded Then MsgBox(OpenFileDialog1.FileName, MsgBoxStyle.Exclamation, MenuOpen.Text)
     End Sub
 
     Private Sub MenuSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuSave.Click
@@ -106,7 +130,7 @@ Public Class FrmMain
         NorleNix.Common.Language = CType(sender, ToolStripItem).Tag
         InitValue(1) = CInt(NorleNix.Common.Language)
         SaveSettings()
-        LanguageHelper.SetLanguage(Cultures(NorleNix.Common.Language), Me)
+        LanguageHelper.SetLanguage(Culture(), Me)
         ' Pages take their texts on Load, so the tree is rebuilt and its first page reopened.
         CurrentContr.LoadTree(TreeView1)
     End Sub
@@ -132,10 +156,15 @@ Public Class FrmMain
             e.Cancel = True
             Return
         End If
+        ClosingStarted = True
         Timer1.Stop()
         If NorleNix.Common.fr IsNot Nothing Then NorleNix.Common.fr.Close()
         NorleNix.Common.fr = Nothing
         NorleNix.Common.COM.Close()
+        ' Inside a cycle (its transfers pump events) the window stays until the cycle, its port now
+        ' closed, is done: under Mono a main window closed in that inner event loop loses the
+        ' program's exit, and the process runs on without a window.
+        If InCycle Then e.Cancel = True
     End Sub
 
 End Class

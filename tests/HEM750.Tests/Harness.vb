@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 
 ''' <summary>
 ''' Test plumbing: one controller and an MDI window as the program has them, pages opened as the
@@ -57,6 +58,20 @@ Public Module Harness
     Public Sub ClosePage()
         If Common.fr IsNot Nothing Then Common.fr.Close()
         Common.fr = Nothing
+    End Sub
+
+    ''' <summary>Clicks a button that opens a modal dialog, and acts on the dialog once it shows.</summary>
+    Public Sub OnDialog(Of T As Form)(ByVal button As Button, ByVal act As Action(Of T))
+        Dim tm As New Timer With {.Interval = 50}
+        AddHandler tm.Tick, Sub()
+                                Dim d As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                If d Is Nothing Then Return
+                                tm.Stop()
+                                act(d)
+                            End Sub
+        tm.Start()
+        button.PerformClick()
+        tm.Dispose()
     End Sub
 
     Public Function Find(Of T As Control)(ByVal frm As Control, ByVal name As String) As T
@@ -120,10 +135,15 @@ Public Module Harness
         File.WriteAllLines(Path.Combine(devDir, "hem-state.txt.poke"), lines)
     End Sub
 
-    ''' <summary>Runs the program's work loop, as its timer does, until done() or the limit.</summary>
+    ''' <summary>
+    ''' Runs the program's work loop, one tick of the main window's timer a cycle (the timer stays
+    ''' stopped between them), until done() or the limit.
+    ''' </summary>
     Public Function RunUntil(ByVal done As Func(Of Boolean), Optional ByVal maxCycles As Integer = 60) As Boolean
+        Dim tick As MethodInfo = GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance)
         For i As Integer = 1 To maxCycles
-            Controller().Main_Cycle()
+            tick.Invoke(MainWindow().Timer1, New Object() {EventArgs.Empty})
+            MainWindow().Timer1.Stop()
             Application.DoEvents()
             If done() Then Return True
         Next

@@ -2,20 +2,6 @@ Imports HEM750
 
 Public Class SensorTests
 
-    ''' <summary>Clicks a button that opens a modal dialog, and acts on the dialog once it shows.</summary>
-    Private Shared Sub OnDialog(Of T As Form)(ByVal button As Button, ByVal act As Action(Of T))
-        Dim tm As New Timer With {.Interval = 50}
-        AddHandler tm.Tick, Sub()
-                                Dim d As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                                If d Is Nothing Then Return
-                                tm.Stop()
-                                act(d)
-                            End Sub
-        tm.Start()
-        button.PerformClick()
-        tm.Dispose()
-    End Sub
-
     <Fact>
     Public Sub CurveDialogEditsItsSensorOnlyOnOk()
         Controller()

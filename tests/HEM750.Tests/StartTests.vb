@@ -1,4 +1,5 @@
 Imports System.IO
+Imports HEM750
 Imports UserControl
 
 ''' <summary>The main window's jobs, as a person starts them from the menu.</summary>
@@ -7,7 +8,7 @@ Public Class StartTests
     Implements IDisposable
 
     Public Sub New()
-        StartDevice("4305=4")
+        StartDevice("2303=0", "2613=4")   ' no password; gearbox pressure under-alarm 1 delay 4 s
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -18,6 +19,12 @@ Public Class StartTests
         Return Find(Of EditConfig_)(OpenPage("柱塞泵设置"), "EditConfig_1")
     End Function
 
+    ''' <summary>Write configuration from the menu, until the work loop has served it.</summary>
+    Private Sub WriteConfiguration()
+        MainWindow().MenuWrite.PerformClick()
+        Assert.True(RunUntil(Function() Not Common.ComCmd.WConfig))
+    End Sub
+
     <Fact>
     Public Sub WindowOpensWithTheTreeAndTheFirstPage()
         Dim main = MainWindow()
@@ -27,16 +34,28 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub ReadThenWriteConfigurationGoesThroughThePage()
-        PumpCylinders()
+    Public Sub ReadThenWriteConfigurationKeepsAnEditThroughADialog()
+        Dim page As Form = OpenPage("变速箱油压")
+        Dim delay As EditConfig_ = Find(Of EditConfig_)(page, "EditConfig_3")
         MainWindow().MenuRead.PerformClick()
-        Assert.True(RunUntil(Function() Not Common.ComCmd.RConfig AndAlso Common.ReadValueFlag))
-        Assert.Equal(4L, PumpCylinders().CValue)
+        Assert.True(RunUntil(Function() Not Common.ComCmd.RConfig))
+        Assert.Equal(4L, delay.CValue)
 
-        PumpCylinders().CValue = 5
-        MainWindow().MenuWrite.PerformClick()
-        Assert.True(RunUntil(Function() Not Common.ComCmd.WConfig))
-        Assert.Equal(5, DeviceValue("4305"))
+        ' Under Mono the curve dialog disables and re-enables the page.
+        delay.CValue = 9
+        OnDialog(Of Frm_curve)(Find(Of Button)(page, "Button1"), Sub(d) d.Button2.PerformClick())
+        WriteConfiguration()
+        Assert.Equal(9, DeviceValue("2613"))
+    End Sub
+
+    <Fact>
+    Public Sub FuelPumpNodeOpensItsPageAndItsSetValueIsWritten()
+        Dim tree As TreeView = MainWindow().TreeView1
+        tree.SelectedNode = tree.Nodes.Find("燃油泵", True)(0)
+        Application.DoEvents()
+        Find(Of EditConfig_)(Common.fr, "EditConfig_1").CValue = 55
+        WriteConfiguration()
+        Assert.Equal(55, DeviceValue("3109"))
     End Sub
 
     <Fact>
@@ -82,8 +101,7 @@ Public Class StartTests
                                     Next
                                 End Sub
         answer.Start()
-        MainWindow().MenuWrite.PerformClick()
-        Assert.True(RunUntil(Function() Not Common.ComCmd.WConfig))
+        WriteConfiguration()
         answer.Stop()
         Assert.NotEqual(5, DeviceValue("4305"))
     End Sub
