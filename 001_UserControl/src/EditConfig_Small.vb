@@ -231,8 +231,8 @@ Public Class EditConfig_
                 _ntScale = 1
             Else
                 _ntScale = value
-                CNumMax = _trackMax / _ntScale
             End If
+            CNumMax = _trackMax / _ntScale
         End Set
     End Property
 
