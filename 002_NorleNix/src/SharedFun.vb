@@ -35,6 +35,8 @@ Public Class SharedFun
             Com.DropDownWidth = maxWidth
         Catch ex As Exception
             Com.DropDownWidth = maxWidth
+        Finally
+            temgraphics.Dispose()
         End Try
     End Sub
 
@@ -64,7 +66,7 @@ Public Class SharedFun
         ElseIf Point = 2 Then
             Return Format(Cint16(monitorValue) / 100, "0.00") + Unit
         ElseIf Point = 3 Then
-            Return Format(Cint16(monitorValue) / 1000, "0.00") + Unit
+            Return Format(Cint16(monitorValue) / 1000, "0.000") + Unit
         Else
             Return Cint16(monitorValue) & Unit
         End If
@@ -221,7 +223,7 @@ Public Class SharedFun
     Public Shared Function GetDoubleNum(ByVal SourceNum As Double, Optional ByVal point As Byte = 1, Optional ByVal Flag As Add_Cut = Add_Cut.进位) As String
         Dim temp As Double
         If point = 0 Then       '保留0位小数
-            temp = CLng(SourceNum * 10) \ 10
+            temp = Fix(SourceNum)
             If Flag = Add_Cut.进位 Then
 
 
@@ -231,7 +233,7 @@ Public Class SharedFun
                     Return temp
                 End If
             Else
-                Return Format(temp, "0.0")
+                Return Format(temp, "0")
             End If
 
         ElseIf point = 1 Then   '保留1位小数
