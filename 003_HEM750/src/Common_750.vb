@@ -249,7 +249,10 @@ Module Common_750
 4:
                 ' A function code with no known reply length sends its request and returns False
                 ' without reading.
-                If ByteNum = 0 Then Return AA
+                If ByteNum = 0 Then
+                    Com_Hold = False
+                    Return AA
+                End If
 
                 If Not TCP_IP Then
                     ReDim pa(ByteNum - 1)
@@ -606,6 +609,12 @@ Module Common_750
                     End While
 
                     debugPrint("接收超时", False)
+                    TryNum = TryNum - 1
+                    If TryNum <= 0 Then
+                        GoTo 2
+                    Else
+                        GoTo 1
+                    End If
 
                 Else
                     ' This wait does not pump Windows messages, so the form stays unresponsive for
@@ -991,7 +1000,7 @@ Module Common_750
             ' When length is given, exactly length bytes are returned, trimmed or padded with zero
             ' bytes.
             If tmplist.Count > length Then
-                tmplist.RemoveRange(length - 1, tmplist.Count - length)
+                tmplist.RemoveRange(length, tmplist.Count - length)
             ElseIf tmplist.Count < length Then
                 tmplist.AddRange(New Byte(length - tmplist.Count - 1) {})
             End If
@@ -1073,6 +1082,7 @@ Module Common_750
         Catch ex As Exception
             Com.DropDownWidth = maxwidth
         End Try
+        objGraphic.Dispose()
     End Sub
 
     Public Function ReadModulePassword() As ReadPWResult
