@@ -330,7 +330,7 @@ Public Class Frm_Sensor_1_5
         ' The curve list for each type follows the same slot rule as InitForm: slots 0 and 1 use
         ' RIU, slot 4 uses Res, and all others use I.
         Select Case ComboBox1.SelectedIndex
-            Case 0, 1      '0：不使用，1：数字一级温度；2：模拟1级压力量程；3：模拟1级液位量程
+            Case 0, 1, Is > 3      '0：不使用，1：数字一级温度；2：模拟1级压力量程；3：模拟1级液位量程
                 If indexTag = 0 Or indexTag = 1 Then       '外围级连：电阻与独立继电器输入共用左屏
                     AddComboItem(Me.ComboBox2, TemperatureCureTypeRIU_C, TemperatureCureTypeRIU_TW, TemperatureCureTypeRIU_E)
                 ElseIf indexTag = 4 Then       '外围级连：独立继电器与电阻输入共用左屏
@@ -357,16 +357,16 @@ Public Class Frm_Sensor_1_5
                 EditConfig_9.CRange = "(0-30000)°C"
                 EditConfig_11.CRange = "(0-30000)°C"
                 EditConfig_12.CRange = "(0-30000)°C"
-                ' The display adds Fahrenheit as 32 + C * 1.8, rounded by "###". For example, 100
+                ' The display adds Fahrenheit as 32 + C * 1.8, rounded by "0". For example, 100
                 ' shows "100°C(212°F)" and 37 shows "37°C(99°F)".
-                EditConfig_1.CView = EditConfig_1.CValue & "°C(" & Format(32 + EditConfig_1.CValue * 1.8, "###") & "°F)"
-                EditConfig_3.CView = EditConfig_3.CValue & "°C(" & Format(32 + EditConfig_3.CValue * 1.8, "###") & "°F)"
-                EditConfig_5.CView = EditConfig_5.CValue & "°C(" & Format(32 + EditConfig_5.CValue * 1.8, "###") & "°F)"
-                EditConfig_6.CView = EditConfig_6.CValue & "°C(" & Format(32 + EditConfig_6.CValue * 1.8, "###") & "°F)"
-                EditConfig_8.CView = EditConfig_8.CValue & "°C(" & Format(32 + EditConfig_8.CValue * 1.8, "###") & "°F)"
-                EditConfig_9.CView = EditConfig_9.CValue & "°C(" & Format(32 + EditConfig_9.CValue * 1.8, "###") & "°F)"
-                EditConfig_11.CView = EditConfig_11.CValue & "°C(" & Format(32 + EditConfig_11.CValue * 1.8, "###") & "°F)"
-                EditConfig_12.CView = EditConfig_12.CValue & "°C(" & Format(32 + EditConfig_12.CValue * 1.8, "###") & "°F)"
+                EditConfig_1.CView = EditConfig_1.CValue & "°C(" & Format(32 + EditConfig_1.CValue * 1.8, "0") & "°F)"
+                EditConfig_3.CView = EditConfig_3.CValue & "°C(" & Format(32 + EditConfig_3.CValue * 1.8, "0") & "°F)"
+                EditConfig_5.CView = EditConfig_5.CValue & "°C(" & Format(32 + EditConfig_5.CValue * 1.8, "0") & "°F)"
+                EditConfig_6.CView = EditConfig_6.CValue & "°C(" & Format(32 + EditConfig_6.CValue * 1.8, "0") & "°F)"
+                EditConfig_8.CView = EditConfig_8.CValue & "°C(" & Format(32 + EditConfig_8.CValue * 1.8, "0") & "°F)"
+                EditConfig_9.CView = EditConfig_9.CValue & "°C(" & Format(32 + EditConfig_9.CValue * 1.8, "0") & "°F)"
+                EditConfig_11.CView = EditConfig_11.CValue & "°C(" & Format(32 + EditConfig_11.CValue * 1.8, "0") & "°F)"
+                EditConfig_12.CView = EditConfig_12.CValue & "°C(" & Format(32 + EditConfig_12.CValue * 1.8, "0") & "°F)"
                 Linguister()
 
             ' The pressure branch sets no CView text, and the value-change handler leaves pressure
@@ -618,7 +618,7 @@ Public Class Frm_Sensor_1_5
             Case 3     '液位：百分比
                 c.CView = c.CValue & "%"
             Case Else
-                c.CView = c.CValue & "°C(" & Format(32 + c.CValue * 1.8, "###") & "°F)"
+                c.CView = c.CValue & "°C(" & Format(32 + c.CValue * 1.8, "0") & "°F)"
         End Select
     End Sub
 
@@ -637,9 +637,9 @@ Public Class Frm_Sensor_1_5
 
     Private Sub TextBox1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox1.MouseClick
         debugPrint(" TextBox1.MouseClick", False)
-        ' And binds tighter than Or, so this reads as "empty, Or (equal to the prompt And not
-        ' equal to any info_Text entry 50)". Clicking clears only those cases.
-        If ((Trim(TextBox1.Text)) = "") Or (TextBox1.Text = Common_750.Info(info_Text.输入传感器名称)) And (TextBox1.Text <> info_Text_C(50)) And (TextBox1.Text <> info_Text_TW(50)) And (TextBox1.Text <> info_Text_E(50)) Then
+        ' Clicking clears an empty box, the current prompt, or any language's info_Text entry 50
+        ' prompt.
+        If ((Trim(TextBox1.Text)) = "") Or (TextBox1.Text = Common_750.Info(info_Text.输入传感器名称)) Or (TextBox1.Text = info_Text_C(50)) Or (TextBox1.Text = info_Text_TW(50)) Or (TextBox1.Text = info_Text_E(50)) Then
             TextBox1.Text = ""
             TextBox1.ForeColor = Color.Black
         End If
@@ -704,6 +704,7 @@ Public Class Frm_Sensor_1_5
         Curve_CommBox = ComboBox2
         frmcurve.Tag = Me.Tag + 4
         frmcurve.ShowDialog()
+        frmcurve.Dispose()
     End Sub
 
     ''' <summary>

@@ -47,4 +47,14 @@ Public Class SensorTests
         Assert.Equal(unit.FindStringExact("MPa"), CInt(cfg.ConfigList(453).IndataValue))
     End Sub
 
+    <Fact>
+    Public Sub ProgrammableSensorTakesTypeFive()
+        Controller()
+        Dim page As Form = OpenPage("可编程传感器1")
+        Find(Of ComboBox)(page, "ComboBox1").SelectedIndex = 5
+        Assert.Equal(0, Find(Of ComboBox)(page, "ComboBox2").SelectedIndex)
+        ClosePage()
+        Assert.Equal(5, CInt(Define_750.BigConfig_2500.ConfigList(200).IndataValue))
+    End Sub
+
 End Class
