@@ -59,17 +59,17 @@ Module Mod_RWWord
             If ReadWriteZiKu(0, 9, &H803C800, 0, "0") = False Then Common.WorkNum = 0 : Exit Sub
 
             Dim i As Integer
-            For i = 0 To 4
-                ' With more than 256 default characters, the first three pages (6 KB, 256 glyphs)
-                ' are kept, and only &H803E000 and &H803E800 are erased. At exactly 256 all five
-                ' pages are erased.
-                If ((ZK.StrDefaultNum > 256) And (i < 3)) Then
+            For i = 0 To 3
+                ' With 256 or more default characters, the first three pages (6 KB, 256 glyphs)
+                ' are kept, and only &H803E000 is erased. Otherwise all four glyph pages are
+                ' erased.
+                If ((ZK.StrDefaultNum >= 256) And (i < 3)) Then
 
                 Else
                     debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ClrFlashZK擦除")
                     debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ClrFlashZK擦除" & "&H803C800 + " & i & " 后2k ")
-                    ' Page i starts at &H803C800 + 2048·i. For i = 4 this is &H803E800, the same
-                    ' page as OtherChar_Addr.
+                    ' Page i starts at &H803C800 + 2048·i. The page at &H803E800, OtherChar_Addr,
+                    ' is not erased here.
                     If ReadWriteZiKu(0, 9, &H803C800 + (2048 * i), 1, "0") = False Then Common.WorkNum = 0 : Exit Sub
                 End If
 
@@ -115,7 +115,8 @@ Module Mod_RWWord
             If ReadWriteZiKu(0, 10, IIf(ZK.StrDefaultNum >= 256, &H803E000, &H803C800), Len(ZK.ByteNum) / 2, ZK.ByteNum) = False Then Common.WorkNum = 0 : Exit Sub
 
             debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "WriteFlashZK写汉字加锁")
-            ' Locks the pages chosen by the same test ClrFlashZK uses for erasing.
+            ' Locks &H803E000 and &H803E800, and with at most 256 default characters the first
+            ' three pages as well.
             For i = 0 To 4
                 If ((ZK.StrDefaultNum > 256) And (i < 3)) Then
                 Else
@@ -125,7 +126,7 @@ Module Mod_RWWord
             Next
         ElseIf ZK.WriteOther Then
             debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "WriteFlashZK写字符")
-            If ReadWriteZiKu(0, 10, &H803E800, Len(ZK.ByteNum), ZK.ByteNum) = False Then Common.WorkNum = 0 : Exit Sub
+            If ReadWriteZiKu(0, 10, &H803E800, Len(ZK.ByteNum) / 2, ZK.ByteNum) = False Then Common.WorkNum = 0 : Exit Sub
             debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "WriteFlashZK写字符加锁")
             If ReadWriteZiKu(0, 9, &H803E800, 2, "0") = False Then Common.WorkNum = 0 : Exit Sub
 
@@ -291,10 +292,10 @@ Module Mod_RWWord
     Sub WriteFlashString()
 
         Dim x As Integer
-        ' / gives a Double, and the assignment rounds to nearest: 3000 bytes gives 1.46, so 1;
-        ' 3500 bytes gives 1.71, so 2. When there is a partial page the Else branch erases pages 0
-        ' to x, so 3000 bytes erases two pages and 3500 bytes erases three.
-        x = Len(ZK.MenuString) / 2 / 2048
+        ' \ keeps only whole pages: 3000 bytes gives 1.46, so 1; 3500 bytes gives 1.71, also 1.
+        ' When there is a partial page the Else branch erases pages 0 to x, so both erase two
+        ' pages.
+        x = (Len(ZK.MenuString) / 2) \ 2048
         If (((Len(ZK.MenuString) / 2) Mod 2048 = 0)) Then
             If ReadWriteZiKu(0, 9, &H8038000, 0, "0") = False Then Common.WorkNum = 0 : Exit Sub
             For i = 0 To x - 1
@@ -656,20 +657,20 @@ Module Mod_RWWord
 
                     Else
                         ' InStr returns 0 when the character is absent, and 0 compares equal to
-                        ' False. CompareMethod.Text matches case-insensitively.
-                        If InStr(ZK.StrWord, strRowStr, CompareMethod.Text) = False Then
+                        ' False. CompareMethod.Binary matches the exact character.
+                        If InStr(ZK.StrWord, strRowStr, CompareMethod.Binary) = False Then
                             ZK.StrWord = ZK.StrWord & strRowStr
                             ZK.WriteNewChinese = True
                         End If
                     End If
                 End If
                 If (LabelStr = False) Then
-                    If (InStr(ZK.StrWord, strRowStr, CompareMethod.Text) > 0) Then
+                    If (InStr(ZK.StrWord, strRowStr, CompareMethod.Binary) > 0) Then
                         ' A position in StrWord becomes a two-byte code from &HFA00 up: position 1
                         ' gives FA00 and position 300 gives FB2B. These codes are indices, so
                         ' StrWord may only grow at its end. Reordering or removing entries changes
                         ' the meaning of every string already encoded.
-                        strTemp = strTemp & Hex(InStr(ZK.StrWord, strRowStr, CompareMethod.Text) + 64000 - 1)
+                        strTemp = strTemp & Hex(InStr(ZK.StrWord, strRowStr, CompareMethod.Binary) + 64000 - 1)
                     Else
                         strTemp = strTemp & Right("0" & Hex(Asc(strRowStr)), 2)
                     End If
@@ -706,12 +707,12 @@ Module Mod_RWWord
             For i = 1 To Len(inString)
                 strtmep1 = Mid(inString, i, 1)
                 If AscW(strtmep1) >= 250 Or Asc(strtmep1) < 0 Then
-                    a = InStr(ZK.StrWord, strtmep1, CompareMethod.Text)
+                    a = InStr(ZK.StrWord, strtmep1, CompareMethod.Binary)
                     If a > 0 Then
                         strTmep = strTmep + Hex(64000 + a - 1)
                     Else
                         ZK.StrWord = ZK.StrWord + strtmep1
-                        a = InStr(ZK.StrWord, strtmep1, CompareMethod.Text)
+                        a = InStr(ZK.StrWord, strtmep1, CompareMethod.Binary)
                         strTmep = strTmep & Hex(64000 + a - 1)
 
                         ZK.WriteNewChinese = True
@@ -760,7 +761,7 @@ Module Mod_RWWord
             Next
             Dim strtmep As String = ""
             For i = 0 To 19
-                If x(i) >= 250 Then
+                If x(i) >= 250 And i < 19 Then
                     ' Inverse of the encoder in WriteZiKu and string_Conversion_A. A lead byte of
                     ' 250 (&HFA) or more, together with the next byte, gives a 1-based StrWord
                     ' position. For example FA 00 gives 1 and FB 2B gives 300. The largest pair,
@@ -919,11 +920,15 @@ RxPack90:
                 If USB_HID_750.ReadReport(vData) = True Then
                     GoTo RxPack93
                 End If
-                ' 20,000,000 ticks of 100 ns is a 2 s timeout. On USB a timeout falls through to
-                ' RxPack93 with vData still zeroed from ReDim.
+                ' 20,000,000 ticks of 100 ns is a 2 s timeout. On USB a timeout counts against
+                ' ReSendNum and the frame is sent again, as on serial.
                 If ((Now.Ticks - TimeCount) > 20000000) Then
                     debugPrint("接收超时")
-                    GoTo RxPack93
+                    ReSendNum = ReSendNum - 1
+                    If ReSendNum > 0 Then
+                        GoTo RxPack90
+                    End If
+                    GoTo ExitZiKu
                 End If
             Loop
 
@@ -958,8 +963,8 @@ RxPack93:
             Calc_CRC(vData(i))
         Next i
 
-        ' For function 10 the reply CRC is computed but not compared. Any path that reaches
-        ' RxPack93 counts as success, including a USB read that timed out.
+        ' For function 10 the reply CRC is computed but not compared. Any reply that reaches
+        ' RxPack93 counts as success.
         If FunNum = 10 Then
             vConfig = True
             GoTo encd
