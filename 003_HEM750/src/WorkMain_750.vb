@@ -288,6 +288,7 @@ Module WorkMain_750
                                 If Not Common_750.ReadWriteData(NorleNix.Common.ModAddr, 6, CType(NorleNix.Common.ComCmd.WriteJZData And &HFFFF, UInt16) + i_temp, Define_750.JZDataBuf(i_temp), 0, -1, 100) Then
                                     NorleNix.Common.WorkNum = 0
                                     NorleNix.Common.ComCmd.WriteJZData = 0
+                                    Define_750.JZFFFFEnable = False
                                     Return    '有一个 没写成功就 停止写入
                                 End If
                             Next
