@@ -6,12 +6,11 @@ Module Main_Work
     Public Event ReadMoreOverEvent_Small As ReadMoreOverEvent_SmallEventHandler
 
     Sub Main_Cycle()
-        Dim Com_readtime As Int16
+        Static Com_readtime As Int16
         Dim ifDebugRead As Boolean = False
         Dim ReadCongfigCount As UShort = 230
         Dim ReadBitCount As UShort = 80
 
-        Com_readtime = 0
         Try
 
             WorkNum += 1 '循环编号用完归1
@@ -502,6 +501,7 @@ Module Main_Work
                 debugPrint(3400 + n & vbTab & a & vbTab & InitConfig(340 + n), False)
                 n += 1US
             Next
+            Return True
         Else
             ExitButtonShow(False)
             Return False
