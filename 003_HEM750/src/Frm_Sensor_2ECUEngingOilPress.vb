@@ -145,6 +145,7 @@ Public Class Frm_Sensor_2ECUEngingOilPress
         fm.Tag = 1
         fm.ShowDialog()
         fm.Close()
+        fm.Dispose()
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) _

@@ -186,6 +186,7 @@ Public Class Frm_Sensor_3GearboxOilPress
         Frm_Uincurve.Tag = CurveTag
         Frm_Uincurve.ShowDialog()
         Frm_Uincurve.Close()
+        Frm_Uincurve.Dispose()
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged

@@ -179,9 +179,10 @@ Public Class Frm_Sensor_4PumpOilPress
         Curve_Caption = Me.Text
         Curve_CommBox = ComboBox1
         Frm_Uincurve.Tag = 3
-        ' ShowDialog blocks until the dialog is dismissed; Close then releases it.
+        ' ShowDialog blocks until the dialog is dismissed; Dispose then releases it.
         Frm_Uincurve.ShowDialog()
         Frm_Uincurve.Close()
+        Frm_Uincurve.Dispose()
     End Sub
     ''' <summary>
     ''' The text test covers both the Chinese and English wording for reserved or unused curve

@@ -198,13 +198,14 @@ Public Class Frm_Sensor_5GearBoxOilTemp
 
         Frm_curve.ShowDialog()
         Frm_curve.Close()
+        Frm_curve.Dispose()
     End Sub
 
     Private Sub EditConfig_1_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditConfig_1.CValueChange, EditConfig_4.CValueChange, EditConfig_5.CValueChange, EditConfig_2.CValueChange, EditConfig_10.CValueChange, EditConfig_11.CValueChange, EditConfig_7.CValueChange, EditConfig_8.CValueChange
         With CType(sender, UserControl.EditConfig_)
-            ' Converts the shown Celsius value to Fahrenheit as 32 + C × 1.8, rounded by the "###"
+            ' Converts the shown Celsius value to Fahrenheit as 32 + C × 1.8, rounded by the "0"
             ' format. For example, 100 gives 212°F and 37 gives 98.6, shown as 99°F.
-            .CView = CType(.CValue, String) & "°C(" & Format((32 + (.CValue * 1.8)), "###") & "°F)"
+            .CView = CType(.CValue, String) & "°C(" & Format((32 + (.CValue * 1.8)), "0") & "°F)"
         End With
     End Sub
 

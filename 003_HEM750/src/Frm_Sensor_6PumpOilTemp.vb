@@ -151,6 +151,7 @@ Public Class Frm_Sensor_6PumpOilTemp
         Frm.Tag = 7
         Frm.ShowDialog()
         Frm.Close()
+        Frm.Dispose()
     End Sub
 
 
@@ -160,7 +161,7 @@ Public Class Frm_Sensor_6PumpOilTemp
     ''' </summary>
     Private Sub EditConfig_1_CValueChange(ByVal sender As Object, ByVal e As System.EventArgs) Handles EditConfig_1.CValueChange, EditConfig_2.CValueChange, EditConfig_4.CValueChange, EditConfig_8.CValueChange, EditConfig_10.CValueChange, EditConfig_11.CValueChange, EditConfig_7.CValueChange, EditConfig_5.CValueChange
         Dim Temp As UserControl.EditConfig_ = sender
-        Temp.CView = CStr(Temp.CValue) + "°C(" + Format(32 + Temp.CValue * 1.8, "###") + "°F)"
+        Temp.CView = CStr(Temp.CValue) + "°C(" + Format(32 + Temp.CValue * 1.8, "0") + "°F)"
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
