@@ -208,7 +208,7 @@ Public Class Frm_Sensor_1ECUEngineTemp
     ''' </summary>
     Private Sub EditConfig_1_CValueChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditConfig_1.CValueChange, EditConfig_2.CValueChange, EditConfig_4.CValueChange, EditConfig_5.CValueChange, EditConfig_8.CValueChange, EditConfig_9.CValueChange, EditConfig_10.CValueChange, EditConfig_12.CValueChange, EditConfig_13.CValueChange, EditConfig_15.CValueChange
         Dim Econfig As UserControl.EditConfig_ = CType(sender, UserControl.EditConfig_)
-        Econfig.CView = CType((((Econfig.CValue) & "°C(") & Format((32 + (Econfig.CValue) * 1.8), "0") & "°F)"), String)
+        Econfig.CView = Econfig.CValue & "°C(" & Format(32 + Econfig.CValue * 1.8, "0") & "°F)"
     End Sub
 
     ''' <summary>

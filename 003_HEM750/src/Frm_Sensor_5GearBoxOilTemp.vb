@@ -205,7 +205,7 @@ Public Class Frm_Sensor_5GearBoxOilTemp
         With CType(sender, UserControl.EditConfig_)
             ' Converts the shown Celsius value to Fahrenheit as 32 + C × 1.8, rounded by the "0"
             ' format. For example, 100 gives 212°F and 37 gives 98.6, shown as 99°F.
-            .CView = CType(.CValue, String) & "°C(" & Format((32 + (.CValue * 1.8)), "0") & "°F)"
+            .CView = .CValue & "°C(" & Format(32 + .CValue * 1.8, "0") & "°F)"
         End With
     End Sub
 
