@@ -1086,10 +1086,7 @@ Module Common_750
     End Sub
 
     Public Function ReadModulePassword() As ReadPWResult
-        ' A SoftPassword of 318 returns correct without any controller traffic.
-        If SoftPassword = 318 Then
-            Return ReadPWResult.密码正确
-        ElseIf ReadWriteData(ModAddr, ComCmd.em3_ReadPara, Mod_Enum_750.Addr_Config_2300 + 3, 1, 0, -1, 100) = False Then
+        If ReadWriteData(ModAddr, ComCmd.em3_ReadPara, Mod_Enum_750.Addr_Config_2300 + 3, 1, 0, -1, 100) = False Then
             Return ReadPWResult.通讯失败
         Else
             ContrPassword = InData(0)

@@ -84,6 +84,8 @@ Public Class StartTests
     <Fact>
     Public Sub WrongPasswordStopsAWrite()
         Poke("2303=5")
+        ' The software password 318 (the factory one) is checked like any other.
+        Define_750.SoftPassword = 318
         PumpCylinders().CValue = 5
         ' Answers the password dialog with a wrong password, and closes the message it brings
         ' (the click runs outside the tick, so the tick can close that message).
@@ -101,8 +103,12 @@ Public Class StartTests
                                     Next
                                 End Sub
         answer.Start()
-        WriteConfiguration()
-        answer.Stop()
+        Try
+            WriteConfiguration()
+        Finally
+            answer.Stop()
+            Define_750.SoftPassword = 0
+        End Try
         Assert.NotEqual(5, DeviceValue("4305"))
     End Sub
 
